@@ -6,7 +6,7 @@ Imports System.Runtime.InteropServices
 Imports System.Resources
 Imports Microsoft.Win32
 
-Imports ComObject = Interop.IsLicenseDotNet
+Imports ComObject = IsLicenseDotNet
 
 #End Region
 
