@@ -1,0 +1,153 @@
+Imports System.Drawing
+Imports System.IO
+Imports System.Reflection
+Imports BodyGuard.BodyGuard
+
+''' <summary>
+''' frmBodyGuardMain created as Main creates it, in a working folder of its own that holds the
+''' placeholder sounds and, when given, a BodyGuardConfig.txt. Its own Load handler, the licence
+''' check, is taken off the form, so the test starts behind the check. Private members and the
+''' Friend controls are reached by name through reflection.
+''' </summary>
+Public Class MainForm
+    Implements IDisposable
+
+    Private Const AnyMember As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
+
+    Public Shared ReadOnly OutputFolder As String = Path.GetDirectoryName(GetType(frmBodyGuardMain).Assembly.Location)
+    Private Shared iPointerStep As Integer = 0
+
+    Public ReadOnly Form As frmBodyGuardMain
+    Public ReadOnly Folder As String
+
+    ''' <summary>The 22 lines of the shipped settings file, with line 13 (the welcome panel) False.</summary>
+    Public Shared Function Settings() As String()
+        Dim lines As String() = File.ReadAllLines(Path.Combine(OutputFolder, "BodyGuardConfig.txt"))
+        lines(12) = "False"
+        Return lines
+    End Function
+
+    Public Sub New(ByVal settingsLines As String(), Optional ByVal workFolder As String = Nothing)
+        Folder = If(workFolder, NewFolder())
+        For Each sound As String In Directory.GetFiles(OutputFolder, "*.wav")
+            File.Copy(sound, Path.Combine(Folder, Path.GetFileName(sound)))
+        Next
+        If settingsLines IsNot Nothing Then File.WriteAllLines(SettingsFile, settingsLines)
+        Environment.CurrentDirectory = Folder
+        Form = New frmBodyGuardMain
+        GetType(Form).GetEvent("Load").RemoveEventHandler(Form, [Delegate].CreateDelegate(GetType(EventHandler), Form, "frmBodyGuardMain_Load"))
+    End Sub
+
+    Public Shared Function NewFolder() As String
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "bodyguard-" & Path.GetRandomFileName())
+        Directory.CreateDirectory(dir)
+        Return dir
+    End Function
+
+    Public ReadOnly Property SettingsFile As String
+        Get
+            Return Path.Combine(Folder, "BodyGuardConfig.txt")
+        End Get
+    End Property
+
+    ''' <summary>A control (Friend property) or a private field of the form, by name.</summary>
+    Default Public Property Item(ByVal name As String) As Object
+        Get
+            Dim p As PropertyInfo = GetType(frmBodyGuardMain).GetProperty(name, AnyMember)
+            If p IsNot Nothing Then Return p.GetValue(Form, Nothing)
+            Return GetType(frmBodyGuardMain).GetField(name, AnyMember).GetValue(Form)
+        End Get
+        Set(ByVal value As Object)
+            GetType(frmBodyGuardMain).GetField(name, AnyMember).SetValue(Form, value)
+        End Set
+    End Property
+
+    ''' <summary>Calls a protected On... method, so the event goes through the handlers joined to it.</summary>
+    Public Shared Sub Raise(ByVal target As Object, ByVal onMethod As String, ByVal e As EventArgs)
+        Try
+            target.GetType().GetMethod(onMethod, AnyMember).Invoke(target, New Object() {e})
+        Catch ex As TargetInvocationException
+            Throw ex.InnerException
+        End Try
+    End Sub
+
+    Public Sub Tick(ByVal timerName As String)
+        Raise(Me(timerName), "OnTick", EventArgs.Empty)
+    End Sub
+
+    Public Sub Click(ByVal controlName As String)
+        Raise(Me(controlName), "OnClick", EventArgs.Empty)
+    End Sub
+
+    Public Sub Scroll(ByVal trackBarName As String, ByVal value As Integer)
+        Me(trackBarName).Value = value
+        Raise(Me(trackBarName), "OnScroll", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>TimerStartup's tick: StartupProcedures, as three seconds after Load.</summary>
+    Public Sub Startup()
+        Tick("TimerStartup")
+    End Sub
+
+    ''' <summary>One minute of the session timer, with the pointer moved before it or left still.</summary>
+    Public Sub Minute(ByVal moved As Boolean)
+        If moved Then
+            iPointerStep = iPointerStep + 1
+            Cursor.Position = New Point(100 + iPointerStep Mod 400, 100 + iPointerStep Mod 300)
+        End If
+        Tick("TimerSessionTime")
+    End Sub
+
+    Public Sub Minutes(ByVal count As Integer, ByVal moved As Boolean)
+        For i As Integer = 1 To count
+            Minute(moved)
+        Next
+    End Sub
+
+    ''' <summary>Ticks a popup's slide timer until it stops itself; returns the ticks taken.</summary>
+    Public Function RunUntilStopped(ByVal timerName As String) As Integer
+        Dim ticks As Integer = 0
+        While Me(timerName).Enabled And ticks < 100
+            Tick(timerName)
+            ticks = ticks + 1
+        End While
+        Return ticks
+    End Function
+
+    Public Shared Sub Pump(ByVal until As Func(Of Boolean))
+        Dim deadline As Date = Now.AddSeconds(10)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop Until until() Or Now > deadline
+    End Sub
+
+    ''' <summary>Shows a form and waits until the window manager has made it the active form.</summary>
+    Public Shared Sub Activate(ByVal target As System.Windows.Forms.Form)
+        target.Show()
+        target.Activate()
+        Pump(Function() System.Windows.Forms.Form.ActiveForm Is target)
+    End Sub
+
+    ''' <summary>Last access time set before the file was written, so the next read moves it on.</summary>
+    Public Function SoundMarked(ByVal fileName As String) As String
+        Dim soundFile As String = Path.Combine(Folder, fileName)
+        File.SetLastAccessTime(soundFile, New Date(2020, 1, 1))
+        Return soundFile
+    End Function
+
+    Public Shared Function WasRead(ByVal soundFile As String) As Boolean
+        Pump(Function() File.GetLastAccessTime(soundFile).Year > 2020)
+        Return File.GetLastAccessTime(soundFile).Year > 2020
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each popup As String In New String() {"objBreakPopup", "objBreakEndedPopup", "objNaggingPopup", "objWaterPopup", "objNagPopup"}
+            Me(popup).Dispose()
+        Next
+        Me("NotifyIconBodyGuard").Visible = False
+        Form.Dispose()
+        Environment.CurrentDirectory = OutputFolder
+    End Sub
+
+End Class
