@@ -20,19 +20,19 @@ Module ChildProcess
         End If
     End Sub
 
-    ''' <summary>Runs mono with the arguments in a working folder; returns its output, or Nothing if it did not end within 30 seconds.</summary>
-    Function RunMono(ByVal arguments As String, ByVal workFolder As String) As String
+    ''' <summary>Runs mono with the arguments in a working folder; returns its exit code, or -1 if it did not end within 30 seconds.</summary>
+    Function RunMono(ByVal arguments As String, ByVal workFolder As String, Optional ByRef output As String = Nothing) As Integer
         Dim info As New ProcessStartInfo("mono", arguments)
         info.WorkingDirectory = workFolder
         info.UseShellExecute = False
         info.RedirectStandardOutput = True
         Using child As Process = Process.Start(info)
-            Dim output As String = child.StandardOutput.ReadToEnd()
+            output = child.StandardOutput.ReadToEnd()
             If Not child.WaitForExit(30000) Then
                 child.Kill()
-                Return Nothing
+                Return -1
             End If
-            Return output
+            Return child.ExitCode
         End Using
     End Function
 

@@ -7,9 +7,9 @@ Public Class StartTests
     Public Sub StartedAsUsersStartIt_EndsAtTheLicenceCheck()
         Dim empty As String = MainForm.NewFolder()
 
-        Dim output As String = ChildProcess.RunMono("""" & Path.Combine(MainForm.OutputFolder, "BodyGuard.exe") & """", empty)
+        Dim exitCode As Integer = ChildProcess.RunMono("""" & Path.Combine(MainForm.OutputFolder, "BodyGuard.exe") & """", empty)
 
-        Assert.NotNull(output)
+        Assert.Equal(0, exitCode)
         Assert.False(File.Exists(Path.Combine(empty, "BodyGuardConfig.txt")))
     End Sub
 
