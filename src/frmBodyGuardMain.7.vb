@@ -76,7 +76,7 @@ Partial Public Class frmBodyGuardMain
         lblSessionHoursInSettings.Text = TrackBarSessionHours.Value.ToString
     End Sub
 
-    Private Sub CheckBoxNag_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub CheckBoxNag_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxNag.CheckedChanged
         If Not CheckBoxNag.Checked Then
             tbTimeNag.Enabled = False
             lblNgaMinutes.ForeColor = Color.Gray
@@ -301,7 +301,7 @@ Partial Public Class frmBodyGuardMain
         End If
     End Sub
 
-    Private Sub chkDryAir_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub chkDryAir_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkDryAir.CheckedChanged
         If chkDryAir.Checked = True Then
             ' Dry air shortens the drink interval by 15 minutes in every room type.
             iDrinkDrynessValueInfluence = 15
@@ -349,7 +349,7 @@ Partial Public Class frmBodyGuardMain
         End If
     End Sub
 
-    Private Sub chkEnableBreakReminder_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub chkEnableBreakReminder_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkEnableBreakReminder.CheckedChanged
         If Not chkEnableBreakReminder.Checked Then
             ' The break sound option is only usable while the break reminder is on.
             chkEnableBreakSound.Enabled = False
@@ -359,13 +359,13 @@ Partial Public Class frmBodyGuardMain
 
     End Sub
 
-    Private Sub chkNotifyEndOfBreak_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub chkNotifyEndOfBreak_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkNotifyEndOfBreak.CheckedChanged
         If Not chkNotifyEndOfBreak.Checked Then : chkEndBreakWithSound.Enabled = False
         ElseIf chkNotifyEndOfBreak.Checked Then : chkEndBreakWithSound.Enabled = True
         End If
     End Sub
 
-    Private Sub chkWaterPopUp_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub chkWaterPopUp_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkWaterPopUp.CheckedChanged
         If Not chkWaterPopUp.Checked Then
             chkDrinkingWithSound.Enabled = False
         ElseIf chkWaterPopUp.Checked Then
