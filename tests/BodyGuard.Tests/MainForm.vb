@@ -14,7 +14,7 @@ Public Class MainForm
 
     Private Const AnyMember As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
 
-    Public Shared ReadOnly OutputFolder As String = Path.GetDirectoryName(GetType(frmBodyGuardMain).Assembly.Location)
+    Public Shared ReadOnly OutputFolder As String = AppDomain.CurrentDomain.BaseDirectory
     Private Shared iPointerStep As Integer = 0
 
     Public ReadOnly Form As frmBodyGuardMain
@@ -30,7 +30,7 @@ Public Class MainForm
     Public Sub New(ByVal settingsLines As String(), Optional ByVal workFolder As String = Nothing)
         Folder = If(workFolder, NewFolder())
         For Each sound As String In Directory.GetFiles(OutputFolder, "*.wav")
-            File.Copy(sound, Path.Combine(Folder, Path.GetFileName(sound)))
+            File.Copy(sound, Path.Combine(Folder, Path.GetFileName(sound)), True)
         Next
         If settingsLines IsNot Nothing Then File.WriteAllLines(SettingsFile, settingsLines)
         Environment.CurrentDirectory = Folder
@@ -50,12 +50,16 @@ Public Class MainForm
         End Get
     End Property
 
-    ''' <summary>A control (Friend property) or a private field of the form, by name.</summary>
+    ''' <summary>A control (Friend property) or a private field of a form, by name.</summary>
+    Public Shared Function Member(ByVal target As Object, ByVal name As String) As Object
+        Dim p As PropertyInfo = target.GetType().GetProperty(name, AnyMember)
+        If p IsNot Nothing Then Return p.GetValue(target, Nothing)
+        Return target.GetType().GetField(name, AnyMember).GetValue(target)
+    End Function
+
     Default Public Property Item(ByVal name As String) As Object
         Get
-            Dim p As PropertyInfo = GetType(frmBodyGuardMain).GetProperty(name, AnyMember)
-            If p IsNot Nothing Then Return p.GetValue(Form, Nothing)
-            Return GetType(frmBodyGuardMain).GetField(name, AnyMember).GetValue(Form)
+            Return Member(Form, name)
         End Get
         Set(ByVal value As Object)
             GetType(frmBodyGuardMain).GetField(name, AnyMember).SetValue(Form, value)
@@ -140,6 +144,44 @@ Public Class MainForm
         Pump(Function() File.GetLastAccessTime(soundFile).Year > 2020)
         Return File.GetLastAccessTime(soundFile).Year > 2020
     End Function
+
+    ''' <summary>
+    ''' A popup whose slide has been started: it rises from the screen's bottom to its rest place at
+    ''' the right edge, plays its sound, holds, then slides down and hides.
+    ''' </summary>
+    Public Sub AssertPopupSlides(ByVal popupName As String, ByVal timerPrefix As String, ByVal soundFile As String)
+        Dim popup As System.Windows.Forms.Form = Me(popupName)
+        Dim sound As String = SoundMarked(soundFile)
+        Dim bounds As Rectangle = System.Windows.Forms.Screen.PrimaryScreen.Bounds
+        Dim restTop As Integer = bounds.Height - popup.Height - 30
+
+        Tick(timerPrefix & "Up")
+        Assert.True(popup.Visible)
+        Assert.InRange(popup.Top, restTop + 1, bounds.Height - 1)
+        RunUntilStopped(timerPrefix & "Up")
+        Assert.Equal(restTop, popup.Top)
+        Assert.Equal(bounds.Width - popup.Width, popup.Left)
+        Assert.True(WasRead(sound))
+
+        Tick(timerPrefix & "Hold")
+        Assert.True(Me(timerPrefix & "Down").Enabled)
+        RunUntilStopped(timerPrefix & "Down")
+        Assert.False(popup.Visible)
+        Assert.True(popup.Top > restTop)
+    End Sub
+
+    ''' <summary>A popup at rest, made the active form: its Close hides it, and the hold does not slide it down.</summary>
+    Public Sub AssertCloseHidesPopup(ByVal popupName As String, ByVal closeButton As String, ByVal timerPrefix As String)
+        Dim popup As System.Windows.Forms.Form = Me(popupName)
+        RunUntilStopped(timerPrefix & "Up")
+        Activate(popup)
+
+        Raise(Member(popup, closeButton), "OnClick", EventArgs.Empty)
+
+        Assert.False(popup.Visible)
+        Tick(timerPrefix & "Hold")
+        Assert.False(Me(timerPrefix & "Down").Enabled)
+    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each popup As String In New String() {"objBreakPopup", "objBreakEndedPopup", "objNaggingPopup", "objWaterPopup", "objNagPopup"}
