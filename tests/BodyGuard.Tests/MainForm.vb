@@ -118,8 +118,8 @@ Public Class MainForm
         Return ticks
     End Function
 
-    Public Shared Sub Pump(ByVal until As Func(Of Boolean))
-        Dim deadline As Date = Now.AddSeconds(10)
+    Public Shared Sub Pump(ByVal until As Func(Of Boolean), Optional ByVal seconds As Integer = 10)
+        Dim deadline As Date = Now.AddSeconds(seconds)
         Do
             Application.DoEvents()
             Threading.Thread.Sleep(20)
@@ -140,8 +140,8 @@ Public Class MainForm
         Return soundFile
     End Function
 
-    Public Shared Function WasRead(ByVal soundFile As String) As Boolean
-        Pump(Function() File.GetLastAccessTime(soundFile).Year > 2020)
+    Public Shared Function WasRead(ByVal soundFile As String, Optional ByVal seconds As Integer = 10) As Boolean
+        Pump(Function() File.GetLastAccessTime(soundFile).Year > 2020, seconds)
         Return File.GetLastAccessTime(soundFile).Year > 2020
     End Function
 
@@ -165,9 +165,10 @@ Public Class MainForm
 
         Tick(timerPrefix & "Hold")
         Assert.True(Me(timerPrefix & "Down").Enabled)
+        Tick(timerPrefix & "Down")
+        Assert.True(popup.Top > restTop)
         RunUntilStopped(timerPrefix & "Down")
         Assert.False(popup.Visible)
-        Assert.True(popup.Top > restTop)
     End Sub
 
     ''' <summary>A popup at rest, made the active form: its Close hides it, and the hold does not slide it down.</summary>

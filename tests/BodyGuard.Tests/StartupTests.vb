@@ -1,0 +1,110 @@
+Imports System.IO
+
+Public Class StartupTests
+
+    <Fact>
+    Public Sub SettingsFile_ReachesTheSettingsTab_AndTheMinuteTimerRuns()
+        Dim lines As String() = {"90", "20", "25", "3", "True", "True", "False", "False", "False", "False", "False", "False", "False", "True", "False", "False", "False", "True", "False", "False", "False", "False"}
+        Using bodyGuard As New MainForm(lines)
+            bodyGuard.Startup()
+
+            Assert.Equal(New Integer() {90, 20, 25, 3}, New Integer() {bodyGuard("tbWorkingTime").Value, bodyGuard("tbTimeOfBreak").Value, bodyGuard("tbTimeNag").Value, bodyGuard("TrackBarSessionHours").Value})
+            For Each checkedBox As String In New String() {"chkDisplayBodyGuardAtBreack", "chkDisplayBodyGuardAtWater", "rbColdRoom", "chkForcePopupsOnTop"}
+                Assert.True(bodyGuard(checkedBox).Checked, checkedBox)
+            Next
+            For Each clearBox As String In New String() {"chkEnableBreakReminder", "chkWaterPopUp", "chkNotifyEndOfBreak", "CheckBoxNag", "chkResetAfterSleep", "rbNormalRoom", "chkDryAir", "chkEnableBreakSound", "chkDrinkingWithSound"}
+                Assert.False(bodyGuard(clearBox).Checked, clearBox)
+            Next
+            Assert.True(bodyGuard("objWaterPopup").TopMost)
+
+            Assert.Equal("1:30 1:30 0:20 25 3", bodyGuard("lblHoursBeforeBreak").Text & ":" & bodyGuard("lblMinutesBeforeBreak").Text & " " & bodyGuard("lblHoursToNextBreak").Text & ":" & bodyGuard("lblMinutesToNextBreak").Text & " " & bodyGuard("lblBreakLengthHours").Text & ":" & bodyGuard("lblBreakLengthMinutes").Text & " " & bodyGuard("lblNgaMinutes").Text & " " & bodyGuard("lblSessionHoursInSettings").Text)
+            Assert.Equal("(Minimum is: 13 minutes)", bodyGuard("lblXminutesDefinedInSettings").Text)
+            Assert.Equal("(Recommended minimum of 1 glass every  2 : 15  h/m).", bodyGuard("lblTimeBetweenGlassesExplanation").Text)
+            Assert.Equal("Next break: 1:30 h:m  /  Next drink: 0:05 h:m", bodyGuard("NotifyIconBodyGuard").Text)
+
+            Assert.True(bodyGuard("TimerSessionTime").Enabled)
+            Assert.Equal(60000, bodyGuard("TimerSessionTime").Interval)
+            Assert.False(bodyGuard("TimerStartup").Enabled)
+            Assert.True(bodyGuard("NotifyIconBodyGuard").Visible)
+            Assert.False(bodyGuard.Form.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MissingSettingsFile_GivesTheDefaults_RewritesTheFile_AndSaysSo()
+        Using bodyGuard As New MainForm(Nothing)
+            Dim messageTitle As String = Nothing
+            Dim closer As New Timer()
+            closer.Interval = 200
+            AddHandler closer.Tick, Sub()
+                                        Dim message As Form = Nothing
+                                        For Each open As Form In Application.OpenForms
+                                            If open IsNot bodyGuard.Form Then message = open
+                                        Next
+                                        If message Is Nothing Then Return
+                                        messageTitle = message.Text
+                                        message.Close()
+                                    End Sub
+            closer.Start()
+
+            bodyGuard.Startup()
+
+            closer.Stop()
+            Assert.Equal("BodyGuard Beta Program", messageTitle)
+            Dim written As String() = File.ReadAllLines(bodyGuard.SettingsFile)
+            Assert.Equal(22, written.Length)
+            Assert.Equal("false", written(12))
+            Assert.Equal(New Integer() {110, 10, 15, 2}, New Integer() {bodyGuard("tbWorkingTime").Value, bodyGuard("tbTimeOfBreak").Value, bodyGuard("tbTimeNag").Value, bodyGuard("TrackBarSessionHours").Value})
+            Assert.True(bodyGuard("rbNormalRoom").Checked)
+            Assert.True(bodyGuard("chkResetAfterSleep").Checked)
+            Assert.False(bodyGuard("chkForcePopupsOnTop").Checked)
+            Assert.True(bodyGuard("TimerSessionTime").Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FirstStart_ShowsTheWelcomePanel()
+        Dim lines As String() = MainForm.Settings()
+        lines(12) = "True"
+        Using bodyGuard As New MainForm(lines)
+            bodyGuard.Startup()
+
+            Assert.True(bodyGuard.Form.Visible)
+            Assert.True(bodyGuard("Panel1").Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WelcomePanelOk_HidesIt()
+        Dim lines As String() = MainForm.Settings()
+        lines(12) = "True"
+        Using bodyGuard As New MainForm(lines)
+            bodyGuard.Startup()
+
+            bodyGuard.Click("btnOkClosePanel")
+
+            Assert.False(bodyGuard("Panel1").Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ResetSession_StartsTheSessionAgainThroughTimerStartup()
+        Using bodyGuard As New MainForm(MainForm.Settings())
+            bodyGuard.Startup()
+            bodyGuard.Minutes(12, True)
+            Assert.Equal("12", bodyGuard("lblSessionMinutes").Text)
+
+            bodyGuard.Click("btnResetSession")
+
+            Assert.False(bodyGuard("TimerSessionTime").Enabled)
+            Assert.True(bodyGuard("TimerStartup").Enabled)
+            bodyGuard.Startup()
+            Assert.Equal(0, bodyGuard("iSessionMinutesNumber"))
+            Assert.Equal(1, bodyGuard("iUserStatus"))
+            Assert.Equal("0:00", bodyGuard("lblSessionHours").Text & ":" & bodyGuard("lblSessionMinutes").Text)
+            Assert.Equal("1:50", bodyGuard("lblHoursToNextBreak").Text & ":" & bodyGuard("lblMinutesToNextBreak").Text)
+            Assert.True(bodyGuard("TimerSessionTime").Enabled)
+        End Using
+    End Sub
+
+End Class
