@@ -27,11 +27,12 @@ Module ChildProcess
         info.UseShellExecute = False
         info.RedirectStandardOutput = True
         Using child As Process = Process.Start(info)
-            output = child.StandardOutput.ReadToEnd()
+            Dim reading As Threading.Tasks.Task(Of String) = child.StandardOutput.ReadToEndAsync()
             If Not child.WaitForExit(30000) Then
                 child.Kill()
                 Return -1
             End If
+            output = reading.Result
             Return child.ExitCode
         End Using
     End Function
