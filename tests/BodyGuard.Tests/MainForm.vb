@@ -27,6 +27,15 @@ Public Class MainForm
         Return lines
     End Function
 
+    ''' <summary>The settings with a working time of 3 minutes and the given break length and nag interval.</summary>
+    Public Shared Function ShortWork(ByVal breakLength As Integer, Optional ByVal nagInterval As Integer = 15) As String()
+        Dim lines As String() = Settings()
+        lines(0) = "3"
+        lines(1) = breakLength.ToString
+        lines(2) = nagInterval.ToString
+        Return lines
+    End Function
+
     Public Sub New(ByVal settingsLines As String(), Optional ByVal workFolder As String = Nothing)
         Folder = If(workFolder, NewFolder())
         For Each sound As String In Directory.GetFiles(OutputFolder, "*.wav")

@@ -1,14 +1,6 @@
 ''' <summary>The tests that read a label's Visible show the form first: a control reads as visible only while its form is.</summary>
 Public Class MinuteTests
 
-    ''' <summary>Working time 3 minutes and the given break length.</summary>
-    Private Shared Function ShortWork(ByVal breakLength As Integer) As String()
-        Dim lines As String() = MainForm.Settings()
-        lines(0) = "3"
-        lines(1) = breakLength.ToString
-        Return lines
-    End Function
-
     Private Shared Function NextBreak(ByVal bodyGuard As MainForm) As String
         Return bodyGuard("lblHoursToNextBreak").Text & ":" & bodyGuard("lblMinutesToNextBreak").Text
     End Function
@@ -50,7 +42,7 @@ Public Class MinuteTests
 
     <Fact>
     Public Sub WorkingTimeReached_MakesABreakDue()
-        Using bodyGuard As New MainForm(ShortWork(2))
+        Using bodyGuard As New MainForm(MainForm.ShortWork(2))
             bodyGuard.Startup()
             bodyGuard.Form.Show()
 
@@ -69,7 +61,7 @@ Public Class MinuteTests
 
     <Fact>
     Public Sub Break_EndsAfterItsLength()
-        Using bodyGuard As New MainForm(ShortWork(2))
+        Using bodyGuard As New MainForm(MainForm.ShortWork(2))
             bodyGuard.Startup()
             bodyGuard.Form.Show()
             bodyGuard.Minutes(3, True)
@@ -89,7 +81,7 @@ Public Class MinuteTests
 
     <Fact>
     Public Sub Break_EndsAtTheFourthMovingMinute()
-        Using bodyGuard As New MainForm(ShortWork(10))
+        Using bodyGuard As New MainForm(MainForm.ShortWork(10))
             bodyGuard.Startup()
             bodyGuard.Form.Show()
             bodyGuard.Minutes(3, True)

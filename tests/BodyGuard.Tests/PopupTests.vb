@@ -1,17 +1,8 @@
 Public Class PopupTests
 
-    ''' <summary>Working time 3 minutes, then the given break length and nag interval.</summary>
-    Private Shared Function ShortWork(ByVal breakLength As Integer, ByVal nagInterval As Integer) As String()
-        Dim lines As String() = MainForm.Settings()
-        lines(0) = "3"
-        lines(1) = breakLength.ToString
-        lines(2) = nagInterval.ToString
-        Return lines
-    End Function
-
     <Fact>
     Public Sub BreakDue_BreakPopupSlidesUp_PlaysItsSound_HoldsAndSlidesDown()
-        Using bodyGuard As New MainForm(ShortWork(2, 15))
+        Using bodyGuard As New MainForm(MainForm.ShortWork(2))
             bodyGuard.Startup()
 
             bodyGuard.Minutes(3, True)
@@ -23,7 +14,7 @@ Public Class PopupTests
 
     <Fact>
     Public Sub BreakPopupClose_HidesIt()
-        Using bodyGuard As New MainForm(ShortWork(2, 15))
+        Using bodyGuard As New MainForm(MainForm.ShortWork(2))
             bodyGuard.Startup()
             bodyGuard.Minutes(3, True)
 
@@ -33,7 +24,7 @@ Public Class PopupTests
 
     <Fact>
     Public Sub BreakSoundOff_PlaysNothing()
-        Dim lines As String() = ShortWork(2, 15)
+        Dim lines As String() = MainForm.ShortWork(2)
         lines(18) = "False"
         Using bodyGuard As New MainForm(lines)
             bodyGuard.Startup()
@@ -48,7 +39,7 @@ Public Class PopupTests
 
     <Fact>
     Public Sub BreakReminderOff_NoPopup_AndShowAtBreakShowsTheMainWindow()
-        Dim lines As String() = ShortWork(2, 15)
+        Dim lines As String() = MainForm.ShortWork(2)
         lines(4) = "True"
         lines(6) = "False"
         Using bodyGuard As New MainForm(lines)
@@ -63,7 +54,7 @@ Public Class PopupTests
 
     <Fact>
     Public Sub BreakEnded_EndOfBreakPopupSlides_AndPlaysItsSound()
-        Using bodyGuard As New MainForm(ShortWork(1, 15))
+        Using bodyGuard As New MainForm(MainForm.ShortWork(1))
             bodyGuard.Startup()
             bodyGuard.Minutes(3, True)
 
@@ -76,7 +67,7 @@ Public Class PopupTests
 
     <Fact>
     Public Sub EndOfBreakPopupClose_HidesIt()
-        Using bodyGuard As New MainForm(ShortWork(1, 15))
+        Using bodyGuard As New MainForm(MainForm.ShortWork(1))
             bodyGuard.Startup()
             bodyGuard.Minutes(3, True)
             bodyGuard.Minute(False)
@@ -87,7 +78,7 @@ Public Class PopupTests
 
     <Fact>
     Public Sub EndOfBreakReminderOff_NoPopup()
-        Dim lines As String() = ShortWork(1, 15)
+        Dim lines As String() = MainForm.ShortWork(1)
         lines(8) = "False"
         Using bodyGuard As New MainForm(lines)
             bodyGuard.Startup()
@@ -112,7 +103,7 @@ Public Class PopupTests
 
     <Fact>
     Public Sub MissedBreak_NagPopupStartsEveryNagInterval_AndSlides()
-        Using bodyGuard As New MainForm(ShortWork(5, 2))
+        Using bodyGuard As New MainForm(MainForm.ShortWork(5, 2))
             WorkAndSkipTheBreak(bodyGuard)
 
             bodyGuard.Minute(True)
@@ -126,7 +117,7 @@ Public Class PopupTests
 
     <Fact>
     Public Sub NagPopupClose_HidesIt()
-        Using bodyGuard As New MainForm(ShortWork(5, 1))
+        Using bodyGuard As New MainForm(MainForm.ShortWork(5, 1))
             WorkAndSkipTheBreak(bodyGuard)
             bodyGuard.Minute(True)
 
@@ -136,7 +127,7 @@ Public Class PopupTests
 
     <Fact>
     Public Sub MissedBreakReminderOff_NoNag()
-        Dim lines As String() = ShortWork(5, 1)
+        Dim lines As String() = MainForm.ShortWork(5, 1)
         lines(9) = "False"
         Using bodyGuard As New MainForm(lines)
             WorkAndSkipTheBreak(bodyGuard)
