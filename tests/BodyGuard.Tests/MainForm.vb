@@ -117,14 +117,18 @@ Public Class MainForm
         Next
     End Sub
 
-    ''' <summary>Ticks a popup's slide timer until it stops itself; returns the ticks taken.</summary>
-    Public Function RunUntilStopped(ByVal timerName As String) As Integer
+    ''' <summary>Ticks a popup's slide timer until it stops itself, at most 100 times.</summary>
+    Public Sub RunUntilStopped(ByVal timerName As String)
         Dim ticks As Integer = 0
         While Me(timerName).Enabled And ticks < 100
             Tick(timerName)
             ticks = ticks + 1
         End While
-        Return ticks
+    End Sub
+
+    ''' <summary>An hours label and a minutes label read together, as "h:mm".</summary>
+    Public Function HoursMinutes(ByVal hoursLabel As String, ByVal minutesLabel As String) As String
+        Return Me(hoursLabel).Text & ":" & Me(minutesLabel).Text
     End Function
 
     Public Shared Sub Pump(ByVal until As Func(Of Boolean), Optional ByVal seconds As Integer = 10)
@@ -142,7 +146,7 @@ Public Class MainForm
         Pump(Function() System.Windows.Forms.Form.ActiveForm Is target)
     End Sub
 
-    ''' <summary>Last access time set before the file was written, so the next read moves it on.</summary>
+    ''' <summary>Sets the sound file's last access time back to 2020, so the next read of it moves the time on.</summary>
     Public Function SoundMarked(ByVal fileName As String) As String
         Dim soundFile As String = Path.Combine(Folder, fileName)
         File.SetLastAccessTime(soundFile, New Date(2020, 1, 1))

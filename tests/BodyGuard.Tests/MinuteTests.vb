@@ -1,10 +1,6 @@
 ''' <summary>The tests that read a label's Visible show the form first: a control reads as visible only while its form is.</summary>
 Public Class MinuteTests
 
-    Private Shared Function NextBreak(ByVal bodyGuard As MainForm) As String
-        Return bodyGuard("lblHoursToNextBreak").Text & ":" & bodyGuard("lblMinutesToNextBreak").Text
-    End Function
-
     <Fact>
     Public Sub MovingPointer_TurnsPausedIntoWorking_AndTheCountdownFalls()
         Using bodyGuard As New MainForm(MainForm.Settings())
@@ -16,10 +12,10 @@ Public Class MinuteTests
             Assert.Equal(2, bodyGuard("iUserStatus"))
             Assert.True(bodyGuard("lblWordsOfWorkingTime").Visible)
             Assert.False(bodyGuard("lblBodyGuardPaused").Visible)
-            Assert.Equal("1:49", NextBreak(bodyGuard))
+            Assert.Equal("1:49", bodyGuard.HoursMinutes("lblHoursToNextBreak", "lblMinutesToNextBreak"))
 
             bodyGuard.Minute(True)
-            Assert.Equal("1:48", NextBreak(bodyGuard))
+            Assert.Equal("1:48", bodyGuard.HoursMinutes("lblHoursToNextBreak", "lblMinutesToNextBreak"))
             Assert.Equal("Next break: 1:48 h:m  /  Next drink: 0:03 h:m", bodyGuard("NotifyIconBodyGuard").Text)
         End Using
     End Sub
@@ -54,7 +50,7 @@ Public Class MinuteTests
             Assert.True(bodyGuard("lblBreakRecommendedNow").Visible)
             Assert.True(bodyGuard("lblCurrentBreakTimeTitle").Visible)
             Assert.False(bodyGuard("lblTimetoNextBreak").Visible)
-            Assert.Equal("0:02", bodyGuard("lblCurrentBreakTimeHours").Text & ":" & bodyGuard("lblCurrentBreakTimeMinutes").Text)
+            Assert.Equal("0:02", bodyGuard.HoursMinutes("lblCurrentBreakTimeHours", "lblCurrentBreakTimeMinutes"))
             Assert.StartsWith("End of break: 0:02 h:m", bodyGuard("NotifyIconBodyGuard").Text)
         End Using
     End Sub
@@ -68,14 +64,14 @@ Public Class MinuteTests
 
             bodyGuard.Minute(False)
             Assert.Equal(3, bodyGuard("iUserStatus"))
-            Assert.Equal("0:01", bodyGuard("lblCurrentBreakTimeHours").Text & ":" & bodyGuard("lblCurrentBreakTimeMinutes").Text)
+            Assert.Equal("0:01", bodyGuard.HoursMinutes("lblCurrentBreakTimeHours", "lblCurrentBreakTimeMinutes"))
             bodyGuard.Minute(False)
 
             Assert.Equal(1, bodyGuard("iUserStatus"))
             Assert.False(bodyGuard("lblBreakRecommendedNow").Visible)
             Assert.True(bodyGuard("lblTimetoNextBreak").Visible)
-            Assert.Equal("0:03", NextBreak(bodyGuard))
-            Assert.Equal("0:02", bodyGuard("lblTotalBreaksHours").Text & ":" & bodyGuard("lblTotalBreaksMinutes").Text)
+            Assert.Equal("0:03", bodyGuard.HoursMinutes("lblHoursToNextBreak", "lblMinutesToNextBreak"))
+            Assert.Equal("0:02", bodyGuard.HoursMinutes("lblTotalBreaksHours", "lblTotalBreaksMinutes"))
         End Using
     End Sub
 
@@ -104,8 +100,8 @@ Public Class MinuteTests
 
             bodyGuard.Minutes(4, False)
 
-            Assert.Equal("0:15", bodyGuard("lblSessionHours").Text & ":" & bodyGuard("lblSessionMinutes").Text)
-            Assert.Equal("0:04", bodyGuard("lblTotalBreaksHours").Text & ":" & bodyGuard("lblTotalBreaksMinutes").Text)
+            Assert.Equal("0:15", bodyGuard.HoursMinutes("lblSessionHours", "lblSessionMinutes"))
+            Assert.Equal("0:04", bodyGuard.HoursMinutes("lblTotalBreaksHours", "lblTotalBreaksMinutes"))
             Assert.Equal("16", bodyGuard("lblAverageBreakPerHour").Text)
             Assert.Equal("Next break: 1:50 h:m  /  Next drink: 1:50 h:m", bodyGuard("NotifyIconBodyGuard").Text)
         End Using

@@ -11,12 +11,12 @@ Public Class SettingsTests
             bodyGuard.Startup()
 
             bodyGuard.Scroll("tbWorkingTime", 65)
-            Assert.Equal("1:05", bodyGuard("lblHoursBeforeBreak").Text & ":" & bodyGuard("lblMinutesBeforeBreak").Text)
-            Assert.Equal("1:05", bodyGuard("lblHoursToNextBreak").Text & ":" & bodyGuard("lblMinutesToNextBreak").Text)
+            Assert.Equal("1:05", bodyGuard.HoursMinutes("lblHoursBeforeBreak", "lblMinutesBeforeBreak"))
+            Assert.Equal("1:05", bodyGuard.HoursMinutes("lblHoursToNextBreak", "lblMinutesToNextBreak"))
             Assert.Equal("(Minimum is: 9 minutes)", bodyGuard("lblXminutesDefinedInSettings").Text)
 
             bodyGuard.Scroll("tbTimeOfBreak", 25)
-            Assert.Equal("0:25", bodyGuard("lblBreakLengthHours").Text & ":" & bodyGuard("lblBreakLengthMinutes").Text)
+            Assert.Equal("0:25", bodyGuard.HoursMinutes("lblBreakLengthHours", "lblBreakLengthMinutes"))
             Assert.Equal("(Minimum is: 23 minutes)", bodyGuard("lblXminutesDefinedInSettings").Text)
 
             bodyGuard.Scroll("tbTimeNag", 7)
@@ -133,7 +133,7 @@ Public Class SettingsTests
             bodyGuard.Click("btnRestoreDefaults")
 
             Assert.Equal(New Integer() {110, 10, 15, 2}, New Integer() {bodyGuard("tbWorkingTime").Value, bodyGuard("tbTimeOfBreak").Value, bodyGuard("tbTimeNag").Value, bodyGuard("TrackBarSessionHours").Value})
-            Assert.Equal("1:50 1:50 0:10 15 2", bodyGuard("lblHoursBeforeBreak").Text & ":" & bodyGuard("lblMinutesBeforeBreak").Text & " " & bodyGuard("lblHoursToNextBreak").Text & ":" & bodyGuard("lblMinutesToNextBreak").Text & " " & bodyGuard("lblBreakLengthHours").Text & ":" & bodyGuard("lblBreakLengthMinutes").Text & " " & bodyGuard("lblNgaMinutes").Text & " " & bodyGuard("lblSessionHoursInSettings").Text)
+            Assert.Equal("1:50 1:50 0:10 15 2", bodyGuard.HoursMinutes("lblHoursBeforeBreak", "lblMinutesBeforeBreak") & " " & bodyGuard.HoursMinutes("lblHoursToNextBreak", "lblMinutesToNextBreak") & " " & bodyGuard.HoursMinutes("lblBreakLengthHours", "lblBreakLengthMinutes") & " " & bodyGuard("lblNgaMinutes").Text & " " & bodyGuard("lblSessionHoursInSettings").Text)
             For Each checkedBox As String In New String() {"chkNotifyEndOfBreak", "CheckBoxNag", "chkEnableBreakReminder", "chkWaterPopUp", "chkResetAfterSleep", "rbNormalRoom", "chkEnableBreakSound", "chkEndBreakWithSound", "chkMissedBreakWithSound", "chkDrinkingWithSound"}
                 Assert.True(bodyGuard(checkedBox).Checked, checkedBox)
             Next

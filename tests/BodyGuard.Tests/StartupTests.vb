@@ -17,7 +17,7 @@ Public Class StartupTests
             Next
             Assert.True(bodyGuard("objWaterPopup").TopMost)
 
-            Assert.Equal("1:30 1:30 0:20 25 3", bodyGuard("lblHoursBeforeBreak").Text & ":" & bodyGuard("lblMinutesBeforeBreak").Text & " " & bodyGuard("lblHoursToNextBreak").Text & ":" & bodyGuard("lblMinutesToNextBreak").Text & " " & bodyGuard("lblBreakLengthHours").Text & ":" & bodyGuard("lblBreakLengthMinutes").Text & " " & bodyGuard("lblNgaMinutes").Text & " " & bodyGuard("lblSessionHoursInSettings").Text)
+            Assert.Equal("1:30 1:30 0:20 25 3", bodyGuard.HoursMinutes("lblHoursBeforeBreak", "lblMinutesBeforeBreak") & " " & bodyGuard.HoursMinutes("lblHoursToNextBreak", "lblMinutesToNextBreak") & " " & bodyGuard.HoursMinutes("lblBreakLengthHours", "lblBreakLengthMinutes") & " " & bodyGuard("lblNgaMinutes").Text & " " & bodyGuard("lblSessionHoursInSettings").Text)
             Assert.Equal("(Minimum is: 13 minutes)", bodyGuard("lblXminutesDefinedInSettings").Text)
             Assert.Equal("(Recommended minimum of 1 glass every  2 : 15  h/m).", bodyGuard("lblTimeBetweenGlassesExplanation").Text)
             Assert.Equal("Next break: 1:30 h:m  /  Next drink: 0:05 h:m", bodyGuard("NotifyIconBodyGuard").Text)
@@ -101,8 +101,8 @@ Public Class StartupTests
             bodyGuard.Startup()
             Assert.Equal(0, bodyGuard("iSessionMinutesNumber"))
             Assert.Equal(1, bodyGuard("iUserStatus"))
-            Assert.Equal("0:00", bodyGuard("lblSessionHours").Text & ":" & bodyGuard("lblSessionMinutes").Text)
-            Assert.Equal("1:50", bodyGuard("lblHoursToNextBreak").Text & ":" & bodyGuard("lblMinutesToNextBreak").Text)
+            Assert.Equal("0:00", bodyGuard.HoursMinutes("lblSessionHours", "lblSessionMinutes"))
+            Assert.Equal("1:50", bodyGuard.HoursMinutes("lblHoursToNextBreak", "lblMinutesToNextBreak"))
             Assert.True(bodyGuard("TimerSessionTime").Enabled)
         End Using
     End Sub
