@@ -55,9 +55,6 @@ Partial Public Class frmBodyGuardMain
         If ingTempTimeNag >= 10 Then : lblNgaMinutes.Text = ingTempTimeNag.ToString
         ElseIf ingTempTimeNag < 10 Then : lblNgaMinutes.Text = "0" & ingTempTimeNag.ToString
         End If
-        ' Timer.Interval must be above 0, so tbTimeNag must not allow 0. Example: 15 minutes *
-        ' 60000 = 900000 ms.
-        TimerNagPopupUp.Interval = tbTimeNag.Value * 60000 '60000 ms is 1 minute.
     End Sub
 
     Private Sub tbTimeOfBreak_Scroll(ByVal sender As Object, ByVal e As EventArgs) Handles tbTimeOfBreak.Scroll

@@ -95,7 +95,7 @@ Public Class PopupTests
     ''' Three working minutes, then a break ended by the 4th moving minute, so the session is longer
     ''' than one working time with next to no break in it.
     ''' </summary>
-    Private Shared Sub WorkAndSkipTheBreak(ByVal bodyGuard As MainForm)
+    Friend Shared Sub WorkAndSkipTheBreak(ByVal bodyGuard As MainForm)
         bodyGuard.Startup()
         bodyGuard.Minutes(6, True)
         Assert.Equal(1, bodyGuard("iUserStatus"))

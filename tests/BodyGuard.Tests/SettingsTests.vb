@@ -6,7 +6,7 @@ Public Class SettingsTests
     Private Const GlassEvery As String = "(Recommended minimum of 1 glass every  "
 
     <Fact>
-    Public Sub Sliders_UpdateTheirLabels_TheCountdown_AndTheNagTimer()
+    Public Sub Sliders_UpdateTheirLabels_AndTheCountdown()
         Using bodyGuard As New MainForm(MainForm.Settings())
             bodyGuard.Startup()
 
@@ -19,12 +19,27 @@ Public Class SettingsTests
             Assert.Equal("0:25", bodyGuard.HoursMinutes("lblBreakLengthHours", "lblBreakLengthMinutes"))
             Assert.Equal("(Minimum is: 23 minutes)", bodyGuard("lblXminutesDefinedInSettings").Text)
 
-            bodyGuard.Scroll("tbTimeNag", 7)
-            Assert.Equal("07", bodyGuard("lblNgaMinutes").Text)
-            Assert.Equal(7 * 60000, bodyGuard("TimerNagPopupUp").Interval)
-
             bodyGuard.Scroll("TrackBarSessionHours", 5)
             Assert.Equal("5", bodyGuard("lblSessionHoursInSettings").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NagSlider_SetsItsLabel_AndTheMissedBreakPopupStillSlidesUpAtTheTimersPace()
+        Using bodyGuard As New MainForm(MainForm.ShortWork(5))
+            PopupTests.WorkAndSkipTheBreak(bodyGuard)
+
+            bodyGuard.Scroll("tbTimeNag", 2)
+            Assert.Equal("02", bodyGuard("lblNgaMinutes").Text)
+            bodyGuard.Minutes(2, True)
+
+            Assert.True(bodyGuard("TimerNagPopupUp").Enabled)
+            Dim popup As Form = bodyGuard("objNaggingPopup")
+            Dim restTop As Integer = Screen.PrimaryScreen.Bounds.Height - popup.Height - 30
+            MainForm.Pump(Function() popup.Top = restTop, 5)
+            Assert.True(popup.Visible)
+            Assert.Equal(restTop, popup.Top)
+            Assert.Equal(Screen.PrimaryScreen.Bounds.Width - popup.Width, popup.Left)
         End Using
     End Sub
 
