@@ -97,28 +97,9 @@ Partial Public Class frmBodyGuardMain
             'creating the configuration file
             stgApplicationPath = System.Environment.CurrentDirectory
             Dim objConfigWriter As New System.IO.StreamWriter(stgApplicationPath & "\BodyGuardConfig.txt")
-            objConfigWriter.WriteLine(tbWorkingTime.Value.ToString)
-            objConfigWriter.WriteLine(tbTimeOfBreak.Value.ToString)
-            objConfigWriter.WriteLine(tbTimeNag.Value.ToString)
-            objConfigWriter.WriteLine(TrackBarSessionHours.Value.ToString)
-            objConfigWriter.WriteLine(chkDisplayBodyGuardAtBreack.Checked.ToString)
-            objConfigWriter.WriteLine(chkDisplayBodyGuardAtWater.Checked.ToString)
-            objConfigWriter.WriteLine(chkEnableBreakReminder.Checked.ToString)
-            objConfigWriter.WriteLine(chkWaterPopUp.Checked.ToString)
-            objConfigWriter.WriteLine(chkNotifyEndOfBreak.Checked.ToString)
-            objConfigWriter.WriteLine(CheckBoxNag.Checked.ToString)
-            objConfigWriter.WriteLine("False")
-            objConfigWriter.WriteLine(chkResetAfterSleep.Checked.ToString)
-            objConfigWriter.WriteLine("false")
-            objConfigWriter.WriteLine(rbColdRoom.Checked.ToString)
-            objConfigWriter.WriteLine(rbNormalRoom.Checked.ToString)
-            objConfigWriter.WriteLine(rbHotRoom.Checked.ToString)
-            objConfigWriter.WriteLine(chkDryAir.Checked.ToString)
-            objConfigWriter.WriteLine("False")
-            objConfigWriter.WriteLine(chkEnableBreakSound.Checked.ToString)
-            objConfigWriter.WriteLine(chkEndBreakWithSound.Checked.ToString)
-            objConfigWriter.WriteLine(chkMissedBreakWithSound.Checked.ToString)
-            objConfigWriter.WriteLine(chkDrinkingWithSound.Checked.ToString)
+            For iWriterCounter As Integer = 0 To iNumberOfConfigurationItems
+                objConfigWriter.WriteLine(ConfigItems.GetValue(iWriterCounter))
+            Next
             objConfigWriter.Close()
             Dim stgMessage, stgTitle As System.String
             Dim olkButtonClicked As MsgBoxResult

@@ -1,4 +1,5 @@
 Imports System.IO
+Imports BodyGuard.BodyGuard
 
 Public Class StartupTests
 
@@ -31,35 +32,49 @@ Public Class StartupTests
     End Sub
 
     <Fact>
-    Public Sub MissingSettingsFile_GivesTheDefaults_RewritesTheFile_AndSaysSo()
+    Public Sub MissingSettingsFile_GivesTheDefaults_SaysSo_AndRewritesTheFileWithThemForTheNextStart()
+        Dim messageTitle As String = Nothing
+        Dim closer As New Timer()
+        closer.Interval = 200
+        AddHandler closer.Tick, Sub()
+                                    For Each open As Form In Application.OpenForms
+                                        If TypeOf open Is frmBodyGuardMain Then Continue For
+                                        messageTitle = open.Text
+                                        open.Close()
+                                        Return
+                                    Next
+                                End Sub
+        Dim folder As String
         Using bodyGuard As New MainForm(Nothing)
-            Dim messageTitle As String = Nothing
-            Dim closer As New Timer()
-            closer.Interval = 200
-            AddHandler closer.Tick, Sub()
-                                        Dim message As Form = Nothing
-                                        For Each open As Form In Application.OpenForms
-                                            If open IsNot bodyGuard.Form Then message = open
-                                        Next
-                                        If message Is Nothing Then Return
-                                        messageTitle = message.Text
-                                        message.Close()
-                                    End Sub
             closer.Start()
-
             bodyGuard.Startup()
-
             closer.Stop()
+
             Assert.Equal("BodyGuard Beta Program", messageTitle)
-            Dim written As String() = File.ReadAllLines(bodyGuard.SettingsFile)
-            Assert.Equal(22, written.Length)
-            Assert.Equal("false", written(12))
-            Assert.Equal(New Integer() {110, 10, 15, 2}, New Integer() {bodyGuard("tbWorkingTime").Value, bodyGuard("tbTimeOfBreak").Value, bodyGuard("tbTimeNag").Value, bodyGuard("TrackBarSessionHours").Value})
-            Assert.True(bodyGuard("rbNormalRoom").Checked)
-            Assert.True(bodyGuard("chkResetAfterSleep").Checked)
-            Assert.False(bodyGuard("chkForcePopupsOnTop").Checked)
-            Assert.True(bodyGuard("TimerSessionTime").Enabled)
+            Assert.Equal(New String() {"110", "10", "15", "2", "False", "False", "True", "True", "True", "True", "False", "True", "False", "False", "True", "False", "False", "False", "True", "True", "True", "True"}, File.ReadAllLines(bodyGuard.SettingsFile))
+            AssertDefaults(bodyGuard)
+            folder = bodyGuard.Folder
         End Using
+
+        messageTitle = Nothing
+        Using bodyGuard As New MainForm(Nothing, folder)
+            closer.Start()
+            bodyGuard.Startup()
+            closer.Stop()
+
+            Assert.Null(messageTitle)
+            AssertDefaults(bodyGuard)
+        End Using
+    End Sub
+
+    Private Shared Sub AssertDefaults(ByVal bodyGuard As MainForm)
+        Assert.Equal(New Integer() {110, 10, 15, 2}, New Integer() {bodyGuard("tbWorkingTime").Value, bodyGuard("tbTimeOfBreak").Value, bodyGuard("tbTimeNag").Value, bodyGuard("TrackBarSessionHours").Value})
+        Assert.True(bodyGuard("rbNormalRoom").Checked)
+        Assert.Equal("(Recommended minimum of 1 glass every  2 : 0  h/m).", bodyGuard("lblTimeBetweenGlassesExplanation").Text)
+        Assert.True(bodyGuard("chkResetAfterSleep").Checked)
+        Assert.True(bodyGuard("chkEnableBreakSound").Checked)
+        Assert.False(bodyGuard("chkForcePopupsOnTop").Checked)
+        Assert.True(bodyGuard("TimerSessionTime").Enabled)
     End Sub
 
     <Fact>
