@@ -158,6 +158,12 @@ Public Class MainForm
         Return File.GetLastAccessTime(soundFile).Year > 2020
     End Function
 
+    ''' <summary>A popup's rest place: at the screen's right edge, 30 pixels above its bottom.</summary>
+    Public Shared Function RestPlace(ByVal popup As System.Windows.Forms.Form) As Point
+        Dim bounds As Rectangle = System.Windows.Forms.Screen.PrimaryScreen.Bounds
+        Return New Point(bounds.Width - popup.Width, bounds.Height - popup.Height - 30)
+    End Function
+
     ''' <summary>
     ''' A popup whose slide has been started: it rises from the screen's bottom to its rest place at
     ''' the right edge, plays its sound, holds, then slides down and hides.
@@ -165,15 +171,13 @@ Public Class MainForm
     Public Sub AssertPopupSlides(ByVal popupName As String, ByVal timerPrefix As String, ByVal soundFile As String)
         Dim popup As System.Windows.Forms.Form = Me(popupName)
         Dim sound As String = SoundMarked(soundFile)
-        Dim bounds As Rectangle = System.Windows.Forms.Screen.PrimaryScreen.Bounds
-        Dim restTop As Integer = bounds.Height - popup.Height - 30
+        Dim restTop As Integer = RestPlace(popup).Y
 
         Tick(timerPrefix & "Up")
         Assert.True(popup.Visible)
-        Assert.InRange(popup.Top, restTop + 1, bounds.Height - 1)
+        Assert.InRange(popup.Top, restTop + 1, System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height - 1)
         RunUntilStopped(timerPrefix & "Up")
-        Assert.Equal(restTop, popup.Top)
-        Assert.Equal(bounds.Width - popup.Width, popup.Left)
+        Assert.Equal(RestPlace(popup), popup.Location)
         Assert.True(WasRead(sound))
 
         Tick(timerPrefix & "Hold")

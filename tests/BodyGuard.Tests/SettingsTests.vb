@@ -35,11 +35,9 @@ Public Class SettingsTests
 
             Assert.True(bodyGuard("TimerNagPopupUp").Enabled)
             Dim popup As Form = bodyGuard("objNaggingPopup")
-            Dim restTop As Integer = Screen.PrimaryScreen.Bounds.Height - popup.Height - 30
-            MainForm.Pump(Function() popup.Top = restTop, 5)
+            MainForm.Pump(Function() popup.Location = MainForm.RestPlace(popup), 5)
             Assert.True(popup.Visible)
-            Assert.Equal(restTop, popup.Top)
-            Assert.Equal(Screen.PrimaryScreen.Bounds.Width - popup.Width, popup.Left)
+            Assert.Equal(MainForm.RestPlace(popup), popup.Location)
         End Using
     End Sub
 
