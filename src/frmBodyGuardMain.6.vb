@@ -69,6 +69,17 @@ Partial Public Class frmBodyGuardMain
                 iReaderCounter = iReaderCounter + 1
             Loop
             objReadingStream.Close()
+            ' A short file, or an entry that its track bar or check box can't take, is damaged too:
+            ' it throws here, so the Catch restores the defaults.
+            If iReaderCounter <= iNumberOfConfigurationItems Then Throw New System.IO.InvalidDataException()
+            Dim ConfigTrackBars() As TrackBar = {tbWorkingTime, tbTimeOfBreak, tbTimeNag, TrackBarSessionHours}
+            For iCheckCounter As Integer = 0 To iNumberOfConfigurationItems
+                If iCheckCounter > 3 Then
+                    Dim bConfigFlag As Boolean = CBool(ConfigItems(iCheckCounter))
+                ElseIf CInt(ConfigItems(iCheckCounter)) < ConfigTrackBars(iCheckCounter).Minimum Or CInt(ConfigItems(iCheckCounter)) > ConfigTrackBars(iCheckCounter).Maximum Then
+                    Throw New System.IO.InvalidDataException()
+                End If
+            Next
         Catch objFileNotFoundException As System.Exception
             If Not objReadingStream Is Nothing Then objReadingStream.Close()
             ConfigItems.SetValue("110", 0)
@@ -96,16 +107,22 @@ Partial Public Class frmBodyGuardMain
 
             'creating the configuration file
             stgApplicationPath = System.Environment.CurrentDirectory
-            Dim objConfigWriter As New System.IO.StreamWriter(stgApplicationPath & "\BodyGuardConfig.txt")
-            For iWriterCounter As Integer = 0 To iNumberOfConfigurationItems
-                objConfigWriter.WriteLine(ConfigItems.GetValue(iWriterCounter))
-            Next
-            objConfigWriter.Close()
+            Dim stgRestoreResult As System.String = "BodyGuard restored the file and you can continue to use BodyGuard normaly."
+            Try
+                Dim objConfigWriter As New System.IO.StreamWriter(stgApplicationPath & "\BodyGuardConfig.txt")
+                For iWriterCounter As Integer = 0 To iNumberOfConfigurationItems
+                    objConfigWriter.WriteLine(ConfigItems.GetValue(iWriterCounter))
+                Next
+                objConfigWriter.Close()
+            Catch objFileWriteException As System.Exception
+                ' A working folder that can't be written, such as a protected one, gets no file.
+                stgRestoreResult = "BodyGuard could not restore the file in " & stgApplicationPath & ", so settings changed now will not be kept."
+            End Try
             Dim stgMessage, stgTitle As System.String
             Dim olkButtonClicked As MsgBoxResult
             Dim olkTypeOfMessageBox As MsgBoxStyle
 
-            stgMessage = "BodyGuard uses default settings as configuration file was damaged or deleted." & vbNewLine & "BodyGuard restored the file and you can continue to use BodyGuard normaly." & vbNewLine & vbNewLine & "If you want other settings then the factory defaults, update configuration in the 'Settings tab'."
+            stgMessage = "BodyGuard uses default settings as configuration file was damaged or deleted." & vbNewLine & stgRestoreResult & vbNewLine & vbNewLine & "If you want other settings then the factory defaults, update configuration in the 'Settings tab'."
             olkTypeOfMessageBox = MsgBoxStyle.Information
             stgTitle = "BodyGuard Beta Program"
             olkButtonClicked = MsgBox(stgMessage, olkTypeOfMessageBox, stgTitle)
@@ -493,31 +510,36 @@ Partial Public Class frmBodyGuardMain
         stgApplicationPath = System.Environment.CurrentDirectory
         ' This overwrites the whole file, one setting per line, in the same order that
         ' StartupProcedures reads.
-        Dim objConfigWriter As New System.IO.StreamWriter(stgApplicationPath & "\BodyGuardConfig.txt")
+        Try
+            Dim objConfigWriter As New System.IO.StreamWriter(stgApplicationPath & "\BodyGuardConfig.txt")
 
-        objConfigWriter.WriteLine(tbWorkingTime.Value.ToString)
-        objConfigWriter.WriteLine(tbTimeOfBreak.Value.ToString)
-        objConfigWriter.WriteLine(tbTimeNag.Value.ToString)
-        objConfigWriter.WriteLine(TrackBarSessionHours.Value.ToString)
-        objConfigWriter.WriteLine(chkDisplayBodyGuardAtBreack.Checked.ToString)
-        objConfigWriter.WriteLine(chkDisplayBodyGuardAtWater.Checked.ToString)
-        objConfigWriter.WriteLine(chkEnableBreakReminder.Checked.ToString)
-        objConfigWriter.WriteLine(chkWaterPopUp.Checked.ToString)
-        objConfigWriter.WriteLine(chkNotifyEndOfBreak.Checked.ToString)
-        objConfigWriter.WriteLine(CheckBoxNag.Checked.ToString)
-        objConfigWriter.WriteLine("False")
-        objConfigWriter.WriteLine(chkResetAfterSleep.Checked.ToString)
-        objConfigWriter.WriteLine("false")
-        objConfigWriter.WriteLine(rbColdRoom.Checked.ToString)
-        objConfigWriter.WriteLine(rbNormalRoom.Checked.ToString)
-        objConfigWriter.WriteLine(rbHotRoom.Checked.ToString)
-        objConfigWriter.WriteLine(chkDryAir.Checked.ToString)
-        objConfigWriter.WriteLine(chkForcePopupsOnTop.Checked.ToString)
-        objConfigWriter.WriteLine(chkEnableBreakSound.Checked.ToString)
-        objConfigWriter.WriteLine(chkEndBreakWithSound.Checked.ToString)
-        objConfigWriter.WriteLine(chkMissedBreakWithSound.Checked.ToString)
-        objConfigWriter.WriteLine(chkDrinkingWithSound.Checked.ToString)
-        objConfigWriter.Close()
+            objConfigWriter.WriteLine(tbWorkingTime.Value.ToString)
+            objConfigWriter.WriteLine(tbTimeOfBreak.Value.ToString)
+            objConfigWriter.WriteLine(tbTimeNag.Value.ToString)
+            objConfigWriter.WriteLine(TrackBarSessionHours.Value.ToString)
+            objConfigWriter.WriteLine(chkDisplayBodyGuardAtBreack.Checked.ToString)
+            objConfigWriter.WriteLine(chkDisplayBodyGuardAtWater.Checked.ToString)
+            objConfigWriter.WriteLine(chkEnableBreakReminder.Checked.ToString)
+            objConfigWriter.WriteLine(chkWaterPopUp.Checked.ToString)
+            objConfigWriter.WriteLine(chkNotifyEndOfBreak.Checked.ToString)
+            objConfigWriter.WriteLine(CheckBoxNag.Checked.ToString)
+            objConfigWriter.WriteLine("False")
+            objConfigWriter.WriteLine(chkResetAfterSleep.Checked.ToString)
+            objConfigWriter.WriteLine("false")
+            objConfigWriter.WriteLine(rbColdRoom.Checked.ToString)
+            objConfigWriter.WriteLine(rbNormalRoom.Checked.ToString)
+            objConfigWriter.WriteLine(rbHotRoom.Checked.ToString)
+            objConfigWriter.WriteLine(chkDryAir.Checked.ToString)
+            objConfigWriter.WriteLine(chkForcePopupsOnTop.Checked.ToString)
+            objConfigWriter.WriteLine(chkEnableBreakSound.Checked.ToString)
+            objConfigWriter.WriteLine(chkEndBreakWithSound.Checked.ToString)
+            objConfigWriter.WriteLine(chkMissedBreakWithSound.Checked.ToString)
+            objConfigWriter.WriteLine(chkDrinkingWithSound.Checked.ToString)
+            objConfigWriter.Close()
+        Catch objFileWriteException As System.Exception
+            ' A working folder that can't be written, such as a protected one, keeps its file as it
+            ' was, and exiting goes on.
+        End Try
         ' Hiding the tray icon before exiting stops a stale icon from staying in the notification
         ' area.
         NotifyIconBodyGuard.Visible = False

@@ -5,7 +5,8 @@ Imports System.IO
 
 ''' <summary>
 ''' What ends the process (the start, Exit) runs in a child process: this test assembly started with
-''' mono, doing one job in the working folder it is given.
+''' mono, doing one job in the working folder it is given; Exit may be given a
+''' second folder to switch to before it.
 ''' </summary>
 Module ChildProcess
 
@@ -14,6 +15,7 @@ Module ChildProcess
             Dim bodyGuard As New MainForm(Nothing, args(1))
             bodyGuard.Startup()
             bodyGuard.Scroll("tbWorkingTime", 95)
+            If args.Length > 2 Then Environment.CurrentDirectory = args(2)
             AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Console.WriteLine("tray icon visible: " & bodyGuard("NotifyIconBodyGuard").Visible.ToString)
             bodyGuard.Click("mnuExitBodyGuard")
             Console.WriteLine("still running")

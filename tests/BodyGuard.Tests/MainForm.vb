@@ -139,6 +139,28 @@ Public Class MainForm
         Loop Until until() Or Now > deadline
     End Sub
 
+    ''' <summary>Runs a job while a timer closes each message box it opens; returns the last one's title, or Nothing.</summary>
+    Public Shared Function MessageTitle(ByVal job As Action) As String
+        Dim title As String = Nothing
+        Dim closer As New Timer()
+        closer.Interval = 200
+        AddHandler closer.Tick, Sub()
+                                    For Each open As System.Windows.Forms.Form In Application.OpenForms
+                                        If TypeOf open Is frmBodyGuardMain Then Continue For
+                                        title = open.Text
+                                        open.Close()
+                                        Return
+                                    Next
+                                End Sub
+        closer.Start()
+        Try
+            job()
+        Finally
+            closer.Dispose()
+        End Try
+        Return title
+    End Function
+
     ''' <summary>Shows a form and waits until the window manager has made it the active form.</summary>
     Public Shared Sub Activate(ByVal target As System.Windows.Forms.Form)
         target.Show()

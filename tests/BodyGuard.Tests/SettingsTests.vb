@@ -183,4 +183,17 @@ Public Class SettingsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Hide_InAFolderThatCannotBeWritten_StillHidesTheWindow()
+        Using bodyGuard As New MainForm(MainForm.Settings())
+            bodyGuard.Startup()
+            MainForm.Activate(bodyGuard.Form)
+            Environment.CurrentDirectory = "/proc"
+
+            bodyGuard.Click("btnClose")
+
+            Assert.False(bodyGuard.Form.Visible)
+        End Using
+    End Sub
+
 End Class

@@ -33,38 +33,42 @@ Public Class StartupTests
 
     <Fact>
     Public Sub MissingSettingsFile_GivesTheDefaults_SaysSo_AndRewritesTheFileWithThemForTheNextStart()
-        Dim messageTitle As String = Nothing
-        Dim closer As New Timer()
-        closer.Interval = 200
-        AddHandler closer.Tick, Sub()
-                                    For Each open As Form In Application.OpenForms
-                                        If TypeOf open Is frmBodyGuardMain Then Continue For
-                                        messageTitle = open.Text
-                                        open.Close()
-                                        Return
-                                    Next
-                                End Sub
         Dim folder As String
         Using bodyGuard As New MainForm(Nothing)
-            closer.Start()
-            bodyGuard.Startup()
-            closer.Stop()
-
-            Assert.Equal("BodyGuard Beta Program", messageTitle)
+            Assert.Equal("BodyGuard Beta Program", MainForm.MessageTitle(AddressOf bodyGuard.Startup))
             Assert.Equal(New String() {"110", "10", "15", "2", "False", "False", "True", "True", "True", "True", "False", "True", "False", "False", "True", "False", "False", "False", "True", "True", "True", "True"}, File.ReadAllLines(bodyGuard.SettingsFile))
             AssertDefaults(bodyGuard)
             folder = bodyGuard.Folder
         End Using
 
-        messageTitle = Nothing
         Using bodyGuard As New MainForm(Nothing, folder)
-            closer.Start()
-            bodyGuard.Startup()
-            closer.Stop()
-
-            Assert.Null(messageTitle)
+            Assert.Null(MainForm.MessageTitle(AddressOf bodyGuard.Startup))
             AssertDefaults(bodyGuard)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub MissingSettingsFile_InAFolderThatCannotBeWritten_StillGivesTheDefaults_AndSaysSo()
+        Using bodyGuard As New MainForm(Nothing)
+            Environment.CurrentDirectory = "/proc"
+            Assert.Equal("BodyGuard Beta Program", MainForm.MessageTitle(AddressOf bodyGuard.Startup))
+            AssertDefaults(bodyGuard)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EmptyOrCutSettingsFile_OrANumberOutOfRange_GivesTheDefaults_AndSaysSo()
+        Dim outOfRange As String() = MainForm.Settings()
+        outOfRange(0) = "500"
+        Dim cutInTheLastLine As String() = MainForm.Settings()
+        cutInTheLastLine(21) = "Tr"
+        For Each lines As String() In New String()() {New String() {}, outOfRange, cutInTheLastLine}
+            Using bodyGuard As New MainForm(lines)
+                Assert.Equal("BodyGuard Beta Program", MainForm.MessageTitle(AddressOf bodyGuard.Startup))
+                Assert.Equal(22, File.ReadAllLines(bodyGuard.SettingsFile).Length)
+                AssertDefaults(bodyGuard)
+            End Using
+        Next
     End Sub
 
     Private Shared Sub AssertDefaults(ByVal bodyGuard As MainForm)

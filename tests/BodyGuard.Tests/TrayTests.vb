@@ -47,7 +47,7 @@ Public Class TrayTests
     End Sub
 
     <Fact>
-    Public Sub Exit_WritesTheSettings_HidesTheIcon_AndEndsTheProgram()
+    Public Sub Exit_WritesTheSettings_HidesTheIcon_AndEndsTheProgram_EvenWhereTheFolderCannotBeWritten()
         Dim folder As String = MainForm.NewFolder()
         Dim settingsFile As String = Path.Combine(folder, "BodyGuardConfig.txt")
         File.WriteAllLines(settingsFile, MainForm.Settings())
@@ -61,6 +61,12 @@ Public Class TrayTests
         Dim written As String() = File.ReadAllLines(settingsFile)
         Assert.Equal(22, written.Length)
         Assert.Equal("95", written(0))
+
+        exitCode = ChildProcess.RunMono("""" & Path.Combine(MainForm.OutputFolder, "BodyGuard.Tests.exe") & """ exit """ & folder & """ /proc", folder, output)
+
+        Assert.Equal(0, exitCode)
+        Assert.Contains("tray icon visible: False", output)
+        Assert.DoesNotContain("still running", output)
     End Sub
 
     <Fact>
