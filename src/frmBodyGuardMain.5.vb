@@ -586,7 +586,7 @@ Partial Public Class frmBodyGuardMain
                 chkGlass5.Visible = True
                 lblTimeGlass5.Text = OurDateAndTime.ToString("H:mm")
             ElseIf iGlassesNumber = 6 Then
-                toolTip1.SetToolTip(PictureBoxGlass7, "")
+                toolTip1.SetToolTip(PictureBoxGlass6, "")
                 PictureBoxGlass6.Visible = True
                 chkGlass6.Visible = True
                 lblTimeGlass6.Text = OurDateAndTime.ToString("H:mm")
