@@ -105,8 +105,8 @@ Partial Public Class frmBodyGuardMain
             ' The handler ignores the unchecked state.
             chkGlass1.Enabled = False
 
-            ' Glass 1 sets the singular title; every other glass sets "Glasses".
-            lblActualGlassesTitle.Text = "Glass"
+            ' One glass counted gives the singular title; more give "Glasses", whichever box is ticked.
+            lblActualGlassesTitle.Text = If(iNumberOfGlassesConsumed = 1, "Glass", "Glasses")
 
             Dim CurrentTime As Date
             CurrentTime = Now()
@@ -140,7 +140,7 @@ Partial Public Class frmBodyGuardMain
             lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text.ToString) + 200).ToString
             chkGlass2.Enabled = False
 
-            lblActualGlassesTitle.Text = "Glasses"
+            lblActualGlassesTitle.Text = If(iNumberOfGlassesConsumed = 1, "Glass", "Glasses")
 
             Dim CurrentTime As Date
             CurrentTime = Now()
@@ -155,7 +155,7 @@ Partial Public Class frmBodyGuardMain
             lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text.ToString) + 200).ToString
             chkGlass3.Enabled = False
 
-            lblActualGlassesTitle.Text = "Glasses"
+            lblActualGlassesTitle.Text = If(iNumberOfGlassesConsumed = 1, "Glass", "Glasses")
 
             Dim CurrentTime As Date
             CurrentTime = Now()
@@ -170,7 +170,7 @@ Partial Public Class frmBodyGuardMain
             lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text.ToString) + 200).ToString
             chkGlass4.Enabled = False
 
-            lblActualGlassesTitle.Text = "Glasses"
+            lblActualGlassesTitle.Text = If(iNumberOfGlassesConsumed = 1, "Glass", "Glasses")
 
             Dim CurrentTime As Date
             CurrentTime = Now()
@@ -185,7 +185,7 @@ Partial Public Class frmBodyGuardMain
             lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text.ToString) + 200).ToString
             chkGlass5.Enabled = False
 
-            lblActualGlassesTitle.Text = "Glasses"
+            lblActualGlassesTitle.Text = If(iNumberOfGlassesConsumed = 1, "Glass", "Glasses")
 
             Dim CurrentTime As Date
             CurrentTime = Now()
@@ -200,7 +200,7 @@ Partial Public Class frmBodyGuardMain
             lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text.ToString) + 200).ToString
             chkGlass6.Enabled = False
 
-            lblActualGlassesTitle.Text = "Glasses"
+            lblActualGlassesTitle.Text = If(iNumberOfGlassesConsumed = 1, "Glass", "Glasses")
 
             Dim CurrentTime As Date
             CurrentTime = Now()
@@ -215,7 +215,7 @@ Partial Public Class frmBodyGuardMain
             lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text.ToString) + 200).ToString
             chkGlass7.Enabled = False
 
-            lblActualGlassesTitle.Text = "Glasses"
+            lblActualGlassesTitle.Text = If(iNumberOfGlassesConsumed = 1, "Glass", "Glasses")
 
             Dim CurrentTime As Date
             CurrentTime = Now()
@@ -230,7 +230,7 @@ Partial Public Class frmBodyGuardMain
             lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text.ToString) + 200).ToString
             chkGlass8.Enabled = False
 
-            lblActualGlassesTitle.Text = "Glasses"
+            lblActualGlassesTitle.Text = If(iNumberOfGlassesConsumed = 1, "Glass", "Glasses")
 
             Dim CurrentTime As Date
             CurrentTime = Now()
@@ -245,7 +245,7 @@ Partial Public Class frmBodyGuardMain
             lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text.ToString) + 200).ToString
             chkGlass9.Enabled = False
 
-            lblActualGlassesTitle.Text = "Glasses"
+            lblActualGlassesTitle.Text = If(iNumberOfGlassesConsumed = 1, "Glass", "Glasses")
 
             Dim CurrentTime As Date
             CurrentTime = Now()
@@ -260,7 +260,7 @@ Partial Public Class frmBodyGuardMain
             lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text.ToString) + 200).ToString
             chkGlass10.Enabled = False
 
-            lblActualGlassesTitle.Text = "Glasses"
+            lblActualGlassesTitle.Text = If(iNumberOfGlassesConsumed = 1, "Glass", "Glasses")
 
             Dim CurrentTime As Date
             CurrentTime = Now()
@@ -275,7 +275,7 @@ Partial Public Class frmBodyGuardMain
             lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text.ToString) + 200).ToString
             chkGlass11.Enabled = False
 
-            lblActualGlassesTitle.Text = "Glasses"
+            lblActualGlassesTitle.Text = If(iNumberOfGlassesConsumed = 1, "Glass", "Glasses")
 
             Dim CurrentTime As Date
             CurrentTime = Now()
@@ -290,7 +290,7 @@ Partial Public Class frmBodyGuardMain
             lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text.ToString) + 200).ToString
             chkGlass12.Enabled = False
 
-            lblActualGlassesTitle.Text = "Glasses"
+            lblActualGlassesTitle.Text = If(iNumberOfGlassesConsumed = 1, "Glass", "Glasses")
 
             Dim CurrentTime As Date
             CurrentTime = Now()
