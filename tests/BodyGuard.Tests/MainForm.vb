@@ -139,8 +139,8 @@ Public Class MainForm
         Loop Until until() Or Now > deadline
     End Sub
 
-    ''' <summary>Runs a job while a timer closes each message box it opens; returns the last one's title, or Nothing.</summary>
-    Public Shared Function MessageTitle(ByVal job As Action) As String
+    ''' <summary>Startup while a timer closes each message box it opens; returns the last one's title, or Nothing.</summary>
+    Public Function StartupMessageTitle() As String
         Dim title As String = Nothing
         Dim closer As New Timer()
         closer.Interval = 200
@@ -154,7 +154,7 @@ Public Class MainForm
                                 End Sub
         closer.Start()
         Try
-            job()
+            Startup()
         Finally
             closer.Dispose()
         End Try

@@ -35,14 +35,14 @@ Public Class StartupTests
     Public Sub MissingSettingsFile_GivesTheDefaults_SaysSo_AndRewritesTheFileWithThemForTheNextStart()
         Dim folder As String
         Using bodyGuard As New MainForm(Nothing)
-            Assert.Equal("BodyGuard Beta Program", MainForm.MessageTitle(AddressOf bodyGuard.Startup))
+            Assert.Equal("BodyGuard Beta Program", bodyGuard.StartupMessageTitle())
             Assert.Equal(New String() {"110", "10", "15", "2", "False", "False", "True", "True", "True", "True", "False", "True", "False", "False", "True", "False", "False", "False", "True", "True", "True", "True"}, File.ReadAllLines(bodyGuard.SettingsFile))
             AssertDefaults(bodyGuard)
             folder = bodyGuard.Folder
         End Using
 
         Using bodyGuard As New MainForm(Nothing, folder)
-            Assert.Null(MainForm.MessageTitle(AddressOf bodyGuard.Startup))
+            Assert.Null(bodyGuard.StartupMessageTitle())
             AssertDefaults(bodyGuard)
         End Using
     End Sub
@@ -51,7 +51,7 @@ Public Class StartupTests
     Public Sub MissingSettingsFile_InAFolderThatCannotBeWritten_StillGivesTheDefaults_AndSaysSo()
         Using bodyGuard As New MainForm(Nothing)
             Environment.CurrentDirectory = "/proc"
-            Assert.Equal("BodyGuard Beta Program", MainForm.MessageTitle(AddressOf bodyGuard.Startup))
+            Assert.Equal("BodyGuard Beta Program", bodyGuard.StartupMessageTitle())
             AssertDefaults(bodyGuard)
         End Using
     End Sub
@@ -64,7 +64,7 @@ Public Class StartupTests
         cutInTheLastLine(21) = "Tr"
         For Each lines As String() In New String()() {New String() {}, outOfRange, cutInTheLastLine}
             Using bodyGuard As New MainForm(lines)
-                Assert.Equal("BodyGuard Beta Program", MainForm.MessageTitle(AddressOf bodyGuard.Startup))
+                Assert.Equal("BodyGuard Beta Program", bodyGuard.StartupMessageTitle())
                 Assert.Equal(22, File.ReadAllLines(bodyGuard.SettingsFile).Length)
                 AssertDefaults(bodyGuard)
             End Using
