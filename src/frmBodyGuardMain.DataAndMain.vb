@@ -90,7 +90,7 @@ Partial Public Class frmBodyGuardMain
     Private iPreviousMouseXPosition As Integer = 0
     Private iPreviousMouseYPosition As Integer = 0
 
-    Private iStopNagging As Boolean = False
+    Private bStopNagging As Boolean = False
 
     ''' <summary>
     ''' This instance and objNaggingPopup are two separate frmNag objects, so state set on one is

@@ -21,15 +21,15 @@ Partial Public Class frmBodyGuardMain
         ElseIf ingUserPickMinutes < 10 Then : lblMinutesBeforeBreak.Text = "0" & ingUserPickMinutes.ToString
         End If
 
-        Dim stgCurrentTimeLeftWorkingtime As Integer = 0
+        Dim ingCurrentTimeLeftWorkingtime As Integer = 0
         Dim ingCurrentTimeLeftMinutes As Integer = 0
         ' Moving the slider restarts the displayed countdown at the full working time and clears
         ' the current break display below.
-        stgCurrentTimeLeftWorkingtime = tbWorkingTime.Value
+        ingCurrentTimeLeftWorkingtime = tbWorkingTime.Value
 
-        lblHoursToNextBreak.Text = Math.Floor(stgCurrentTimeLeftWorkingtime / 60).ToString
+        lblHoursToNextBreak.Text = Math.Floor(ingCurrentTimeLeftWorkingtime / 60).ToString
 
-        ingCurrentTimeLeftMinutes = CInt((stgCurrentTimeLeftWorkingtime / 60 - Math.Floor(stgCurrentTimeLeftWorkingtime / 60)) * 60) 'this is a code to notice when user wants 35, 40, 45
+        ingCurrentTimeLeftMinutes = CInt((ingCurrentTimeLeftWorkingtime / 60 - Math.Floor(ingCurrentTimeLeftWorkingtime / 60)) * 60) 'this is a code to notice when user wants 35, 40, 45
 
         ' The value is already under 60 here, so running it through the formula again gives it
         ' back unchanged. Example: 50 / 60 = 0.833, floor 0, times 60 is 50.

@@ -80,7 +80,7 @@ Partial Public Class frmBodyGuardMain
                     Throw New System.IO.InvalidDataException()
                 End If
             Next
-        Catch objFileNotFoundException As System.Exception
+        Catch objConfigReadException As System.Exception
             If Not objReadingStream Is Nothing Then objReadingStream.Close()
             ConfigItems.SetValue("110", 0)
             ConfigItems.SetValue("10", 1)
@@ -276,7 +276,7 @@ Partial Public Class frmBodyGuardMain
         iUserStatus = 1
         iPreviousMouseXPosition = 0
         iPreviousMouseYPosition = 0
-        iStopNagging = False
+        bStopNagging = False
         bThisIsNewBreak = True
         iTimeLeftToNextBreak = 0
         iMinutesLeftBeforNextBreak = 0
@@ -317,20 +317,20 @@ Partial Public Class frmBodyGuardMain
         lblHoursToNextBreak.Text = lblHoursBeforeBreak.Text
         lblMinutesToNextBreak.Text = lblMinutesBeforeBreak.Text
         NotifyIconBodyGuard.Text = "Next break: " & lblHoursToNextBreak.Text & ":" & lblMinutesToNextBreak.Text & " h:m" & " " & " / " & " Next drink: " & lblNextGlassHours.Text & ":" & lblNextGlassMinutes.Text & " h:m"
-        Dim iDrinkMinutesValue1 As Integer = 0
+        Dim iBreakMinutesValue As Integer = 0
 
         lblBreakLengthHours.Text = Math.Floor(tbTimeOfBreak.Value / 60).ToString
 
 
-        iDrinkMinutesValue1 = CInt(((tbTimeOfBreak.Value / 60) - Math.Floor(tbTimeOfBreak.Value / 60)) * 60)
+        iBreakMinutesValue = CInt(((tbTimeOfBreak.Value / 60) - Math.Floor(tbTimeOfBreak.Value / 60)) * 60)
 
-        If iDrinkMinutesValue1 >= 10 Then
+        If iBreakMinutesValue >= 10 Then
             lblBreakLengthMinutes.Text = CInt(((tbTimeOfBreak.Value / 60) - Math.Floor(tbTimeOfBreak.Value / 60)) * 60).ToString
         Else
 
 
-            If iDrinkMinutesValue1 < 10 Then
-                lblBreakLengthMinutes.Text = "0" & iDrinkMinutesValue1.ToString
+            If iBreakMinutesValue < 10 Then
+                lblBreakLengthMinutes.Text = "0" & iBreakMinutesValue.ToString
             End If
         End If
 
@@ -367,9 +367,9 @@ Partial Public Class frmBodyGuardMain
             End If
         End If
 
-        Dim stgSystemDate As Date = Now
+        Dim dtSystemDate As Date = Now
         ' "g" is the short date plus short time of the current culture.
-        Dim stgNowDate As System.String = stgSystemDate.ToString("g")
+        Dim stgNowDate As System.String = dtSystemDate.ToString("g")
 
         lblTimeAndDate.Text = stgNowDate
         ' Session start is kept in DateTime ticks of 100 ns.
