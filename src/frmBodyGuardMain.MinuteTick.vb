@@ -12,7 +12,6 @@ Partial Public Class frmBodyGuardMain
         ' by comparing this tick's position with the last tick's.
         Dim iAverageBreakPerHour As Double
         Dim pReal As Double
-        Dim Breaks As Int32
         Dim LenghtOfBreaksAsInt32 As Int32
         Dim SessionLenghtAsInt32 As Int32
         Dim MinutesDifference As Int64
@@ -25,7 +24,6 @@ Partial Public Class frmBodyGuardMain
         MouseXPosition = MousePoint.X
         MouseYPosition = MousePoint.Y
 
-        Breaks = 0
         SessionMinutes = 0
         iSessionMinutesNumber = iSessionMinutesNumber + 1
         iWindowPositionStep = 0
@@ -132,7 +130,7 @@ Partial Public Class frmBodyGuardMain
                 If iTotalBreaksMinutesAdd1 >= 10 Then
                     lblTotalBreaksMinutes.Text = CInt(((iTotalAccumulationOfBreakTime / 60) - Math.Floor(iTotalAccumulationOfBreakTime / 60)) * 60).ToString
                 ElseIf iTotalBreaksMinutesAdd1 < 10 Then
-                    lblTotalBreaksMinutes.Text = "0" & CInt(iTotalBreaksMinutesAdd1)
+                    lblTotalBreaksMinutes.Text = "0" & iTotalBreaksMinutesAdd1.ToString
                 End If
 
                 lblWordsOfWorkingTime.Visible = False
@@ -339,7 +337,7 @@ Partial Public Class frmBodyGuardMain
             If iTotalBreaksMinutesAdd1 >= 10 Then
                 lblTotalBreaksMinutes.Text = CInt(((iTotalAccumulationOfBreakTime / 60) - Math.Floor(iTotalAccumulationOfBreakTime / 60)) * 60).ToString
             ElseIf iTotalBreaksMinutesAdd1 < 10 Then
-                lblTotalBreaksMinutes.Text = "0" & CInt(iTotalBreaksMinutesAdd1)
+                lblTotalBreaksMinutes.Text = "0" & iTotalBreaksMinutesAdd1.ToString
             End If
 
 
@@ -447,8 +445,8 @@ Partial Public Class frmBodyGuardMain
         pReal = 0
 
         'Convert to integer minutes
-        SessionLenghtAsInt32 = (CInt(lblSessionHours.Text.ToString) * 60) + CInt(lblSessionMinutes.Text.ToString)
-        LenghtOfBreaksAsInt32 = (CInt(lblTotalBreaksHours.Text.ToString) * 60) + CInt(lblTotalBreaksMinutes.Text.ToString)
+        SessionLenghtAsInt32 = (CInt(lblSessionHours.Text) * 60) + CInt(lblSessionMinutes.Text)
+        LenghtOfBreaksAsInt32 = (CInt(lblTotalBreaksHours.Text) * 60) + CInt(lblTotalBreaksMinutes.Text)
 
         'Calculate the ratio of break time to session time
         pReal = (LenghtOfBreaksAsInt32 / SessionLenghtAsInt32)
@@ -537,7 +535,6 @@ Partial Public Class frmBodyGuardMain
                 toolTip1.SetToolTip(PictureBoxGlass12, "")
             End If
 
-            Dim iCounter As Integer = 0
             iBreakEndPopupHeight = objBreakEndedPopup.Height
             objBreakEndedPopup.Left = Screen.Bounds.Width - objBreakEndedPopup.Width
             objBreakEndedPopup.Top = Screen.Bounds.Height

@@ -20,9 +20,7 @@ Partial Public Class frmBodyGuardMain
             iMinute = (iDrinkIntervalValue / 60 - Math.Floor(iDrinkIntervalValue / 60)) * 60
             ' Minutes below 10 get a leading zero, so 65 minutes reads "1 : 05".
             If iMinute >= 10 Then
-                Dim iCheck As Integer
-                iCheck = (iDrinkIntervalValue / 60 - Math.Floor(iDrinkIntervalValue / 60)) * 60
-                stgMinutes = (iCheck).ToString
+                stgMinutes = iMinute.ToString
             ElseIf iMinute < 10 Then
                 stgMinutes = "0" & iMinute.ToString
             End If
@@ -45,9 +43,7 @@ Partial Public Class frmBodyGuardMain
             stgHours = Math.Floor(iDrinkIntervalValue / 60).ToString
             iMinute = (iDrinkIntervalValue / 60 - Math.Floor(iDrinkIntervalValue / 60)) * 60
             If iMinute >= 10 Then
-                Dim iCheck As Integer
-                iCheck = (iDrinkIntervalValue / 60 - Math.Floor(iDrinkIntervalValue / 60)) * 60
-                stgMinutes = (iCheck).ToString
+                stgMinutes = iMinute.ToString
             ElseIf iMinute < 10 Then
                 stgMinutes = "0" & iMinute.ToString
             End If
@@ -104,8 +100,6 @@ Partial Public Class frmBodyGuardMain
     ''' height saved here sets the slide-down step.
     ''' </summary>
     Private Sub TimerBreakPopupHold_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerBreakPopupHold.Tick
-        Dim iCounter As Integer
-        iCounter = 0
         iCurrentPopUp = 1
         iBreakPopupHeight = objBreakPopup.Height
         iWindowTop = Screen.Bounds.Height - objBreakPopup.Height
@@ -182,8 +176,6 @@ Partial Public Class frmBodyGuardMain
     ''' shown.
     ''' </summary>
     Private Sub TimerBreakEndedPopupHold_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerBreakEndedPopupHold.Tick
-        Dim iCounter As Integer
-        iCounter = 0
         iCurrentPopUp = 2
         iBreakEndPopupHeight = objBreakEndedPopup.Height
         iWindowTop = Screen.Bounds.Height - objBreakEndedPopup.Height
@@ -253,8 +245,6 @@ Partial Public Class frmBodyGuardMain
     ''' Holds for one tick and records popup 3 before the slide down.
     ''' </summary>
     Private Sub TimerNagPopupHold_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerNagPopupHold.Tick
-        Dim iCounter As Integer
-        iCounter = 0
         iCurrentPopUp = 3
         iNagPopupHeight = objNagPopup.Height
         iWindowTop = Screen.Bounds.Height - objNagPopup.Height
@@ -318,8 +308,6 @@ Partial Public Class frmBodyGuardMain
     ''' Holds for one tick, records popup 4 and slides down only if still shown.
     ''' </summary>
     Private Sub TimerWaterPopupHold_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerWaterPopupHold.Tick
-        Dim iCounter As Integer
-        iCounter = 0
         iCurrentPopUp = 4
         iWaterPopupHeight = objWaterPopup.Height
         iWindowTop = Screen.Bounds.Height - objWaterPopup.Height

@@ -97,10 +97,10 @@ Partial Public Class frmBodyGuardMain
         If chkGlass1.Checked = True Then
             ' The running count is kept only in the label text and read back with CInt, so that
             ' label must always hold a plain integer.
-            iNumberOfGlassesConsumed = CInt(lblActualWaterGlasses.Text.ToString) + 1
+            iNumberOfGlassesConsumed = CInt(lblActualWaterGlasses.Text) + 1
             lblActualWaterGlasses.Text = iNumberOfGlassesConsumed.ToString
             ' Each glass counts as 200 cc. Example: 8 glasses give 1600.
-            lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text.ToString) + 200).ToString
+            lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text) + 200).ToString
             ' The box is locked once ticked, so each glass is counted once and cannot be unticked.
             ' The handler ignores the unchecked state.
             chkGlass1.Enabled = False
@@ -108,10 +108,8 @@ Partial Public Class frmBodyGuardMain
             ' One glass counted gives the singular title; more give "Glasses", whichever box is ticked.
             lblActualGlassesTitle.Text = If(iNumberOfGlassesConsumed = 1, "Glass", "Glasses")
 
-            Dim CurrentTime As Date
-            CurrentTime = Now()
             ' "H" is the 24-hour clock with no leading zero, e.g. 9:05 or 14:30.
-            ToolTip1.SetToolTip(PictureBoxGlass1, "Marked as consumed at: " & CurrentTime.ToString("H:mm"))
+            ToolTip1.SetToolTip(PictureBoxGlass1, "Marked as consumed at: " & Now.ToString("H:mm"))
         End If
     End Sub
 
@@ -135,166 +133,144 @@ Partial Public Class frmBodyGuardMain
 
     Private Sub chkGlass2_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkGlass2.CheckedChanged
         If chkGlass2.Checked = True Then
-            iNumberOfGlassesConsumed = CInt(lblActualWaterGlasses.Text.ToString) + 1
+            iNumberOfGlassesConsumed = CInt(lblActualWaterGlasses.Text) + 1
             lblActualWaterGlasses.Text = iNumberOfGlassesConsumed.ToString
-            lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text.ToString) + 200).ToString
+            lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text) + 200).ToString
             chkGlass2.Enabled = False
 
             lblActualGlassesTitle.Text = If(iNumberOfGlassesConsumed = 1, "Glass", "Glasses")
 
-            Dim CurrentTime As Date
-            CurrentTime = Now()
-            ToolTip1.SetToolTip(PictureBoxGlass2, "Marked as consumed at: " & CurrentTime.ToString("H:mm"))
+            ToolTip1.SetToolTip(PictureBoxGlass2, "Marked as consumed at: " & Now.ToString("H:mm"))
         End If
     End Sub
 
     Private Sub chkGlass3_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkGlass3.CheckedChanged
         If chkGlass3.Checked = True Then
-            iNumberOfGlassesConsumed = CInt(lblActualWaterGlasses.Text.ToString) + 1
+            iNumberOfGlassesConsumed = CInt(lblActualWaterGlasses.Text) + 1
             lblActualWaterGlasses.Text = iNumberOfGlassesConsumed.ToString
-            lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text.ToString) + 200).ToString
+            lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text) + 200).ToString
             chkGlass3.Enabled = False
 
             lblActualGlassesTitle.Text = If(iNumberOfGlassesConsumed = 1, "Glass", "Glasses")
 
-            Dim CurrentTime As Date
-            CurrentTime = Now()
-            ToolTip1.SetToolTip(PictureBoxGlass3, "Marked as consumed at: " & CurrentTime.ToString("H:mm"))
+            ToolTip1.SetToolTip(PictureBoxGlass3, "Marked as consumed at: " & Now.ToString("H:mm"))
         End If
     End Sub
 
     Private Sub chkGlass4_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkGlass4.CheckedChanged
         If chkGlass4.Checked = True Then
-            iNumberOfGlassesConsumed = CInt(lblActualWaterGlasses.Text.ToString) + 1
+            iNumberOfGlassesConsumed = CInt(lblActualWaterGlasses.Text) + 1
             lblActualWaterGlasses.Text = iNumberOfGlassesConsumed.ToString
-            lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text.ToString) + 200).ToString
+            lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text) + 200).ToString
             chkGlass4.Enabled = False
 
             lblActualGlassesTitle.Text = If(iNumberOfGlassesConsumed = 1, "Glass", "Glasses")
 
-            Dim CurrentTime As Date
-            CurrentTime = Now()
-            ToolTip1.SetToolTip(PictureBoxGlass4, "Marked as consumed at: " & CurrentTime.ToString("H:mm"))
+            ToolTip1.SetToolTip(PictureBoxGlass4, "Marked as consumed at: " & Now.ToString("H:mm"))
         End If
     End Sub
 
     Private Sub chkGlass5_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkGlass5.CheckedChanged
         If chkGlass5.Checked = True Then
-            iNumberOfGlassesConsumed = CInt(lblActualWaterGlasses.Text.ToString) + 1
+            iNumberOfGlassesConsumed = CInt(lblActualWaterGlasses.Text) + 1
             lblActualWaterGlasses.Text = iNumberOfGlassesConsumed.ToString
-            lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text.ToString) + 200).ToString
+            lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text) + 200).ToString
             chkGlass5.Enabled = False
 
             lblActualGlassesTitle.Text = If(iNumberOfGlassesConsumed = 1, "Glass", "Glasses")
 
-            Dim CurrentTime As Date
-            CurrentTime = Now()
-            ToolTip1.SetToolTip(PictureBoxGlass5, "Marked as consumed at: " & CurrentTime.ToString("H:mm"))
+            ToolTip1.SetToolTip(PictureBoxGlass5, "Marked as consumed at: " & Now.ToString("H:mm"))
         End If
     End Sub
 
     Private Sub chkGlass6_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkGlass6.CheckedChanged
         If chkGlass6.Checked = True Then
-            iNumberOfGlassesConsumed = CInt(lblActualWaterGlasses.Text.ToString) + 1
+            iNumberOfGlassesConsumed = CInt(lblActualWaterGlasses.Text) + 1
             lblActualWaterGlasses.Text = iNumberOfGlassesConsumed.ToString
-            lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text.ToString) + 200).ToString
+            lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text) + 200).ToString
             chkGlass6.Enabled = False
 
             lblActualGlassesTitle.Text = If(iNumberOfGlassesConsumed = 1, "Glass", "Glasses")
 
-            Dim CurrentTime As Date
-            CurrentTime = Now()
-            ToolTip1.SetToolTip(PictureBoxGlass6, "Marked as consumed at: " & CurrentTime.ToString("H:mm"))
+            ToolTip1.SetToolTip(PictureBoxGlass6, "Marked as consumed at: " & Now.ToString("H:mm"))
         End If
     End Sub
 
     Private Sub chkGlass7_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkGlass7.CheckedChanged
         If chkGlass7.Checked = True Then
-            iNumberOfGlassesConsumed = CInt(lblActualWaterGlasses.Text.ToString) + 1
+            iNumberOfGlassesConsumed = CInt(lblActualWaterGlasses.Text) + 1
             lblActualWaterGlasses.Text = iNumberOfGlassesConsumed.ToString
-            lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text.ToString) + 200).ToString
+            lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text) + 200).ToString
             chkGlass7.Enabled = False
 
             lblActualGlassesTitle.Text = If(iNumberOfGlassesConsumed = 1, "Glass", "Glasses")
 
-            Dim CurrentTime As Date
-            CurrentTime = Now()
-            ToolTip1.SetToolTip(PictureBoxGlass7, "Marked as consumed at: " & CurrentTime.ToString("H:mm"))
+            ToolTip1.SetToolTip(PictureBoxGlass7, "Marked as consumed at: " & Now.ToString("H:mm"))
         End If
     End Sub
 
     Private Sub chkGlass8_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkGlass8.CheckedChanged
         If chkGlass8.Checked = True Then
-            iNumberOfGlassesConsumed = CInt(lblActualWaterGlasses.Text.ToString) + 1
+            iNumberOfGlassesConsumed = CInt(lblActualWaterGlasses.Text) + 1
             lblActualWaterGlasses.Text = iNumberOfGlassesConsumed.ToString
-            lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text.ToString) + 200).ToString
+            lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text) + 200).ToString
             chkGlass8.Enabled = False
 
             lblActualGlassesTitle.Text = If(iNumberOfGlassesConsumed = 1, "Glass", "Glasses")
 
-            Dim CurrentTime As Date
-            CurrentTime = Now()
-            ToolTip1.SetToolTip(PictureBoxGlass8, "Marked as consumed at: " & CurrentTime.ToString("H:mm"))
+            ToolTip1.SetToolTip(PictureBoxGlass8, "Marked as consumed at: " & Now.ToString("H:mm"))
         End If
     End Sub
 
     Private Sub chkGlass9_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkGlass9.CheckedChanged
         If chkGlass9.Checked = True Then
-            iNumberOfGlassesConsumed = CInt(lblActualWaterGlasses.Text.ToString) + 1
+            iNumberOfGlassesConsumed = CInt(lblActualWaterGlasses.Text) + 1
             lblActualWaterGlasses.Text = iNumberOfGlassesConsumed.ToString
-            lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text.ToString) + 200).ToString
+            lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text) + 200).ToString
             chkGlass9.Enabled = False
 
             lblActualGlassesTitle.Text = If(iNumberOfGlassesConsumed = 1, "Glass", "Glasses")
 
-            Dim CurrentTime As Date
-            CurrentTime = Now()
-            ToolTip1.SetToolTip(PictureBoxGlass9, "Marked as consumed at: " & CurrentTime.ToString("H:mm"))
+            ToolTip1.SetToolTip(PictureBoxGlass9, "Marked as consumed at: " & Now.ToString("H:mm"))
         End If
     End Sub
 
     Private Sub chkGlass10_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkGlass10.CheckedChanged
         If chkGlass10.Checked = True Then
-            iNumberOfGlassesConsumed = CInt(lblActualWaterGlasses.Text.ToString) + 1
+            iNumberOfGlassesConsumed = CInt(lblActualWaterGlasses.Text) + 1
             lblActualWaterGlasses.Text = iNumberOfGlassesConsumed.ToString
-            lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text.ToString) + 200).ToString
+            lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text) + 200).ToString
             chkGlass10.Enabled = False
 
             lblActualGlassesTitle.Text = If(iNumberOfGlassesConsumed = 1, "Glass", "Glasses")
 
-            Dim CurrentTime As Date
-            CurrentTime = Now()
-            ToolTip1.SetToolTip(PictureBoxGlass10, "Marked as consumed at: " & CurrentTime.ToString("H:mm"))
+            ToolTip1.SetToolTip(PictureBoxGlass10, "Marked as consumed at: " & Now.ToString("H:mm"))
         End If
     End Sub
 
     Private Sub chkGlass11_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkGlass11.CheckedChanged
         If chkGlass11.Checked = True Then
-            iNumberOfGlassesConsumed = CInt(lblActualWaterGlasses.Text.ToString) + 1
+            iNumberOfGlassesConsumed = CInt(lblActualWaterGlasses.Text) + 1
             lblActualWaterGlasses.Text = iNumberOfGlassesConsumed.ToString
-            lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text.ToString) + 200).ToString
+            lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text) + 200).ToString
             chkGlass11.Enabled = False
 
             lblActualGlassesTitle.Text = If(iNumberOfGlassesConsumed = 1, "Glass", "Glasses")
 
-            Dim CurrentTime As Date
-            CurrentTime = Now()
-            ToolTip1.SetToolTip(PictureBoxGlass11, "Marked as consumed at: " & CurrentTime.ToString("H:mm"))
+            ToolTip1.SetToolTip(PictureBoxGlass11, "Marked as consumed at: " & Now.ToString("H:mm"))
         End If
     End Sub
 
     Private Sub chkGlass12_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkGlass12.CheckedChanged
         If chkGlass12.Checked = True Then
-            iNumberOfGlassesConsumed = CInt(lblActualWaterGlasses.Text.ToString) + 1
+            iNumberOfGlassesConsumed = CInt(lblActualWaterGlasses.Text) + 1
             lblActualWaterGlasses.Text = iNumberOfGlassesConsumed.ToString
-            lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text.ToString) + 200).ToString
+            lblActualWaterCc.Text = (CInt(lblActualWaterCc.Text) + 200).ToString
             chkGlass12.Enabled = False
 
             lblActualGlassesTitle.Text = If(iNumberOfGlassesConsumed = 1, "Glass", "Glasses")
 
-            Dim CurrentTime As Date
-            CurrentTime = Now()
-            ToolTip1.SetToolTip(PictureBoxGlass12, "Marked as consumed at: " & CurrentTime.ToString("H:mm"))
+            ToolTip1.SetToolTip(PictureBoxGlass12, "Marked as consumed at: " & Now.ToString("H:mm"))
         End If
     End Sub
 

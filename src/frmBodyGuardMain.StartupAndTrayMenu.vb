@@ -37,11 +37,9 @@ Partial Public Class frmBodyGuardMain
         StartSessionTicks = 0
         iTimerNagCounter = 0
         TimerNagPopupUp.Interval = tbTimeNag.Value * 60000
-        Dim stgConfigFile As System.String
         Dim stgDrinkHours As System.String
         Dim stgDrinkMinutes As System.String
         Dim iDrinkMinutesValue As Integer
-        Dim stgDrinkingTimeText1, stgDrinkingTimeText2, stgDrinkingTimeText3 As String
 
         'Reading the configuration file 
         Dim ConfigItems(iNumberOfConfigurationItems) As String
@@ -493,9 +491,6 @@ Partial Public Class frmBodyGuardMain
             Me.Hide()
             Panel1.Visible = False
         End If
-
-
-        stgConfigFile = "Software\elnovik\boodyguard\"
 
     End Sub
 
