@@ -70,10 +70,10 @@ Partial Public Class frmBodyGuardMain
         If chkResetAfterSleep.Checked = True Then
             'Cancel the session if the computer goes in Sleep mode.
             CurrentTimeTicks = Math.Abs(DateTime.Now.Ticks)
-            ' There are 600,000,000 ticks of 100 ns in a minute, so 90 minutes of wall time gives
-            ' 54,000,000,000 / 600,000,000 = 90. If wall-clock minutes exceed the minutes this
-            ' timer has counted, ticks were missed while the machine slept.
-            MinutesDifference = Math.Abs(CurrentTimeTicks - StartSessionTicks) / 600000000
+            ' A minute is TimeSpan.TicksPerMinute ticks of 100 ns, so 90 minutes of wall time gives
+            ' 90. If wall-clock minutes exceed the minutes this timer has counted, ticks were
+            ' missed while the machine slept.
+            MinutesDifference = Math.Abs(CurrentTimeTicks - StartSessionTicks) / TimeSpan.TicksPerMinute
 
             If MinutesDifference > iSessionMinutesNumber Then
                 'if iSessionMinutesNumber is smaller tha MinutesDifference then the PC went to sleep

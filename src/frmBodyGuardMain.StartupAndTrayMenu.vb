@@ -72,7 +72,7 @@ Partial Public Class frmBodyGuardMain
             If iReaderCounter <= iNumberOfConfigurationItems Then Throw New System.IO.InvalidDataException()
             Dim ConfigTrackBars() As TrackBar = {tbWorkingTime, tbTimeOfBreak, tbTimeNag, TrackBarSessionHours}
             For iCheckCounter As Integer = 0 To iNumberOfConfigurationItems
-                If iCheckCounter > 3 Then
+                If iCheckCounter >= ConfigTrackBars.Length Then
                     Dim bConfigFlag As Boolean = CBool(ConfigItems(iCheckCounter))
                 ElseIf CInt(ConfigItems(iCheckCounter)) < ConfigTrackBars(iCheckCounter).Minimum Or CInt(ConfigItems(iCheckCounter)) > ConfigTrackBars(iCheckCounter).Maximum Then
                     Throw New System.IO.InvalidDataException()
