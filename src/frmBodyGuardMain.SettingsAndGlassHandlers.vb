@@ -404,48 +404,7 @@ Partial Public Class frmBodyGuardMain
 
     Private Sub btnClose_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClose.Click
         'Save data!
-        stgApplicationPath = System.Environment.CurrentDirectory
-        ' The line order here is the whole file format: one value per line and no keys, so moving,
-        ' adding or removing a line shifts every value after it. The file goes into the current
-        ' directory, which is not always the folder the program lives in.
-        Try
-            Dim writer As New System.IO.StreamWriter(stgApplicationPath & "\BodyGuardConfig.txt")
-            writer.WriteLine((tbWorkingTime.Value).ToString)
-            writer.WriteLine((tbTimeOfBreak.Value).ToString)
-            writer.WriteLine((tbTimeNag.Value).ToString)
-            writer.WriteLine((TrackBarSessionHours.Value).ToString)
-            writer.WriteLine((chkDisplayBodyGuardAtBreack.Checked).ToString)
-            writer.WriteLine((chkDisplayBodyGuardAtWater.Checked).ToString)
-
-            writer.WriteLine((chkEnableBreakReminder.Checked).ToString)
-            writer.WriteLine((chkWaterPopUp.Checked).ToString)
-
-            writer.WriteLine((chkNotifyEndOfBreak.Checked).ToString)
-            writer.WriteLine((CheckBoxNag.Checked).ToString)
-            ' Fixed placeholder line that keeps the following values at their positions in the file.
-            writer.WriteLine("False") 'Unused
-            writer.WriteLine((chkResetAfterSleep.Checked).ToString)
-            ' Another fixed placeholder; written in lower case, unlike the "False" above.
-            writer.WriteLine("false")    'Unused
-
-            writer.WriteLine((rbColdRoom.Checked).ToString)
-            writer.WriteLine((rbNormalRoom.Checked).ToString)
-            writer.WriteLine((rbHotRoom.Checked).ToString)
-            writer.WriteLine((chkDryAir.Checked).ToString)
-
-            writer.WriteLine((chkForcePopupsOnTop.Checked).ToString)
-
-            writer.WriteLine((chkEnableBreakSound.Checked).ToString)
-            writer.WriteLine((chkEndBreakWithSound.Checked).ToString)
-
-            writer.WriteLine((chkMissedBreakWithSound.Checked).ToString)
-            writer.WriteLine((chkDrinkingWithSound.Checked).ToString)
-            writer.Close()
-        Catch objFileWriteException As System.Exception
-            ' A working folder that can't be written, such as a protected one, keeps its file as it
-            ' was, and hiding goes on.
-        End Try
-
+        SaveConfigFile()
 
         ' Hides whichever form is active at the moment, not necessarily Me.
         Form.ActiveForm.Hide()

@@ -55,7 +55,7 @@ Partial Public Class frmBodyGuardMain
             Dim strConfigFileLine As String = "0"
             ' Each line is one setting, stored by position. Index 0 to 3 are track-bar numbers and
             ' 4 to 21 are True/False flags. The writers in this method and in
-            ' mnuExitBodyGuard_Click must keep exactly this order.
+            ' SaveConfigFile must keep exactly this order.
             Do
                 strConfigFileLine = objReadingStream.ReadLine
                 If strConfigFileLine Is Nothing Then
@@ -501,10 +501,24 @@ Partial Public Class frmBodyGuardMain
 
     Private Sub mnuExitBodyGuard_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuExitBodyGuard.Click
 
+        SaveConfigFile()
+        ' Hiding the tray icon before exiting stops a stale icon from staying in the notification
+        ' area.
+        NotifyIconBodyGuard.Visible = False
+        Me.Close()
+        End
+
+    End Sub
+
+    ''' <summary>
+    ''' Saves the settings for Exit and Hide.
+    ''' </summary>
+    Private Sub SaveConfigFile()
         'creating the configuration file
         stgApplicationPath = System.Environment.CurrentDirectory
         ' This overwrites the whole file, one setting per line, in the same order that
-        ' StartupProcedures reads.
+        ' StartupProcedures reads. The line order is the whole file format: no keys, so moving,
+        ' adding or removing a line shifts every value after it.
         Try
             Dim objConfigWriter As New System.IO.StreamWriter(stgApplicationPath & "\BodyGuardConfig.txt")
 
@@ -518,8 +532,10 @@ Partial Public Class frmBodyGuardMain
             objConfigWriter.WriteLine(chkWaterPopUp.Checked.ToString)
             objConfigWriter.WriteLine(chkNotifyEndOfBreak.Checked.ToString)
             objConfigWriter.WriteLine(CheckBoxNag.Checked.ToString)
+            ' Fixed placeholder line that keeps the following values at their positions in the file.
             objConfigWriter.WriteLine("False")
             objConfigWriter.WriteLine(chkResetAfterSleep.Checked.ToString)
+            ' Another fixed placeholder; written in lower case, unlike the "False" above.
             objConfigWriter.WriteLine("false")
             objConfigWriter.WriteLine(rbColdRoom.Checked.ToString)
             objConfigWriter.WriteLine(rbNormalRoom.Checked.ToString)
@@ -533,14 +549,8 @@ Partial Public Class frmBodyGuardMain
             objConfigWriter.Close()
         Catch objFileWriteException As System.Exception
             ' A working folder that can't be written, such as a protected one, keeps its file as it
-            ' was, and exiting goes on.
+            ' was, and exiting or hiding goes on.
         End Try
-        ' Hiding the tray icon before exiting stops a stale icon from staying in the notification
-        ' area.
-        NotifyIconBodyGuard.Visible = False
-        Me.Close()
-        End
-
     End Sub
 
     ''' <summary>
